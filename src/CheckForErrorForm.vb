@@ -1,0 +1,252 @@
+Public Class CheckForErrorForm
+
+    Public Check As Threading.Thread
+
+    Private Sub CheckErrorForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Stops the scan so it no longer writes to this form after closing.
+        Check.Abort()
+    End Sub
+
+    Private Sub CheckError_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' The scan thread writes to the label, list and buttons directly; this stops WinForms from
+        ' throwing on those cross-thread writes.
+        System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
+
+        'Fix PrintScreen Error
+        MinimumSize = Size
+        ' Equal minimum and maximum lock the window size.
+        MaximumSize = Size
+
+        'Language Set
+        Label1.Text = My.Resources.Form_CheckForError_ErrorListLabel
+        Brush.Text = My.Resources.Form_CheckForError_RefurbishButton
+        CopyAll.Text = My.Resources.Form_CheckForError_CopyButton
+        Text = My.Resources.Form_CheckForError_Title
+
+        'Check Start
+        ErrorList.Items.Clear()
+        Check = New System.Threading.Thread(New System.Threading.ThreadStart(AddressOf CheckError))
+        Check.Start()
+    End Sub
+
+    Private Sub CheckError()
+        ' Both buttons stay disabled until the whole scan ends, so a rerun cannot be started
+        ' mid-scan.
+        CopyAll.Enabled = False
+        Brush.Enabled = False
+
+        'AITriggerType
+        Dim num As Long
+        Dim AITriggerTypes() As String = Split(ZZZZZZ.AITriggerTypes, vbCrLf)
+        Dim AITriggerType() As String
+        Dim AITriggerTypeText As String
+        Dim AITriggerTypename As String
+        Dim i As Long
+        With ErrorList.Items
+            If ZZZZZZ.RilesFileUnit Is Nothing Then
+                .Add(My.Resources.CheckForError_Info_No_Rules)
+            End If
+
+            'AITriggerType
+            num = UBound(AITriggerTypes)
+            ' Element 0 of each split list is never checked; scanning starts at 1.
+            For i = 1 To num
+                AITriggerTypename = Split(AITriggerTypes(i), "=")(0)
+                ' With UBound 9 the total shown is 7.
+                Label1.Text = Replace(Replace(Replace(My.Resources.CheckForError_Check_AITriggerType, "%1", i.ToString), "%2", AITriggerTypename), "%3", (num - 2).ToString)
+                AITriggerTypeText = AITriggerTypes(i).Trim
+                If AITriggerTypeText <> "" Then
+                    Try
+                        ' Fields split on commas, so field 0 still holds "name=". A line with
+                        ' fewer than 15 fields throws after earlier checks may already have added
+                        ' entries.
+                        AITriggerType = Split(AITriggerTypeText, ",")
+                        'TeamTypes
+                        If ZZZZZZ.TeamTypesList.IndexOf(AITriggerType(1).Trim) = -1 Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_AITriggerType_TeamTypes_Not_Exist, "%1", AITriggerTypename), "%2", AITriggerType(1)))
+                        End If
+                        'Trigger
+                        If -1 > Val(AITriggerType(4)) Or Val(AITriggerType(4).Trim) > 7 Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_AITriggerType_Trigger_Wrong, "%1", AITriggerTypename), "%2", AITriggerType(4)))
+                        End If
+                        'TeamTypes2
+                        If ZZZZZZ.TeamTypesList.IndexOf(AITriggerType(14).Trim) = -1 And AITriggerType(14).Trim <> "<none>" Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_AITriggerType_TeamTypes2_Not_Exist, "%1", AITriggerTypename), "%2", AITriggerType(14)))
+                        End If
+                        'Country
+                        If ZZZZZZ.RilesFileUnit IsNot Nothing Then
+                            If Array.IndexOf(ZZZZZZ.RilesFileCountries, AITriggerType(2).Trim) = -1 Then
+                                .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_AITriggerType_Country_Not_Exist, "%1", AITriggerTypename), "%2", AITriggerType(2)))
+                            End If
+                        End If
+
+                    Catch
+                        .Add(Replace(My.Resources.CheckForError_Info_Error_AITriggerType_Unknown, "%1", AITriggerTypename))
+                    End Try
+                End If
+            Next
+            AITriggerType = Nothing
+            AITriggerTypes = Nothing
+            AITriggerTypename = Nothing
+
+            'TeamType
+            Dim TeamTypes As String()
+            TeamTypes = Split(ZZZZZZ.TeamTypesList, vbCrLf)
+            Dim TeamType As String
+            num = UBound(TeamTypes)
+            For i = 1 To num
+                Label1.Text = Replace(Replace(Replace(My.Resources.CheckForError_Check_TeamType, "%1", i.ToString), "%2", TeamTypes(i)), "%3", (num - 2).ToString)
+                TeamType = TeamTypes(i).Trim
+                If TeamType <> "" Then
+                    Try
+                        'VeteranLevel
+                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "VeteranLevel")
+                        ' A non-numeric or empty VeteranLevel cannot be compared with the number 1
+                        ' and throws, so the team is reported as unknown and its later checks are
+                        ' skipped.
+                        If AITriggerTypeText <> 1 Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_VeteranLevel, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                        End If
+                        'Script
+                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "Script")
+                        If ZZZZZZ.ScriptTypesList.IndexOf(AITriggerTypeText) = -1 Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_TeamType_Script_Not_Exist, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                        End If
+                        'TaskForce
+                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "TaskForce")
+                        If ZZZZZZ.TaskForcesList.IndexOf(AITriggerTypeText) = -1 Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_TeamType_TaskForce_Not_Exist, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                        End If
+                        'House
+                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "House")
+                        If AITriggerTypeText = "Nod" Or AITriggerTypeText = "GDI" Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_House_Maybe_TS, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                        ElseIf AITriggerTypeText <> "<none>" Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_House, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                        End If
+                        'Droppod
+                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "Droppod")
+                        ' Any value other than exactly "no" warns, including an empty one.
+                        If AITriggerTypeText <> "no" Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_Droppod, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                        End If
+                        'OnTransOnly
+                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "OnTransOnly")
+                        If AITriggerTypeText <> "no" Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_OnTransOnly, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                        End If
+                        'IonImmune
+                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "IonImmune")
+                        If AITriggerTypeText <> "no" Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_IonImmune, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                        End If
+
+                        If ZZZZZZ.Yuri Then
+                            'MindControlDecision
+                            AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "MindControlDecision")
+                            ' Non-numeric text throws here and is reported as unknown; 0 to 5
+                            ' inclusive passes.
+                            If AITriggerTypeText < 0 Or AITriggerTypeText > 5 Then
+                                .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_MindControlDecision, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                            End If
+                        End If
+
+                    Catch
+                        .Add(Replace(My.Resources.CheckForError_Info_Error_TeamType_Unknown, "%1", TeamTypes(i)))
+                    End Try
+                End If
+            Next
+            AITriggerType = Nothing
+            TeamTypes = Nothing
+            AITriggerTypeText = Nothing
+
+            'TaskForce
+            Dim TaskForces As String()
+            TaskForces = Split(ZZZZZZ.TaskForcesList, vbCrLf)
+            Dim TaskForce As String
+            num = UBound(TaskForces)
+            ' Joined once so each unit lookup is one string search.
+            Dim RilesFileString As String = Join(ZZZZZZ.RilesFileUnit, vbCrLf)
+            Dim Index As Short = 0
+            For i = 1 To num
+                Label1.Text = Replace(Replace(Replace(My.Resources.CheckForError_Check_TaskForce, "%1", i.ToString), "%2", TaskForces(i)), "%3", (num - 2).ToString)
+                TaskForce = TaskForces(i).Trim
+                If TaskForce <> "" Then
+                    Try
+                        'Group
+                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TaskForces, TaskForce, "Group")
+                        If AITriggerTypeText <> "-1" Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TaskForce_Group, "%1", TaskForces(i)), "%2", AITriggerTypeText))
+                        End If
+
+                        If ZZZZZZ.RilesFileUnit IsNot Nothing Then
+                            Index = 0
+                            ' Slots "0" to "20" are all read, 21 in total; empty slots are skipped
+                            ' without stopping the loop.
+                            Do
+                                'Unit
+                                AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TaskForces, TaskForce, Index.ToString)
+                                If AITriggerTypeText <> "" Then
+                                    ' Each slot holds "count,unit"; "2,E1" gives "E1". A slot
+                                    ' without a comma throws and ends this task force's slot
+                                    ' checks.
+                                    AITriggerTypeText = Split(AITriggerTypeText, ",")(1)
+                                    ' Substring test on the joined rules text, so a unit name
+                                    ' found anywhere in it counts as present.
+                                    If RilesFileString.IndexOf(AITriggerTypeText) = -1 Then
+                                        .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_TaskForce_Unit, "%1", TaskForce), "%2", AITriggerTypeText))
+                                    End If
+                                End If
+                                Index += 1
+                            Loop While Index <= 20
+                        End If
+
+                    Catch
+                        .Add(Replace(My.Resources.CheckForError_Info_Error_TaskForce_Unknown, "%1", TaskForces(i)))
+                    End Try
+                End If
+            Next
+        End With
+
+        'Finish
+        Label1.Text = Replace(My.Resources.CheckForError_Check_Finish, "%1", ErrorList.Items.Count.ToString)
+
+        CopyAll.Enabled = True
+        Brush.Enabled = True
+    End Sub
+
+    Private Sub Brush_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Brush.Click
+        ' The running scan is stopped before the list is cleared and a new one starts.
+        Check.Abort()
+
+        ErrorList.Items.Clear()
+        ' Load repeats the whole setup, including creating and starting a new thread.
+        CheckError_Load(sender, e)
+    End Sub
+
+    Private Sub ErrorList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ErrorList.SelectedIndexChanged, ErrorList.Click
+        ' With nothing selected, SelectedIndex is -1 and the lookup fails; the error is ignored
+        ' and the text stays as it was.
+        On Error Resume Next
+        ErrorText.Text = ErrorList.Items.Item(ErrorList.SelectedIndex)
+    End Sub
+
+    Private Sub ErrorList_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ErrorList.DoubleClick
+        On Error Resume Next
+        My.Computer.Clipboard.SetText(ErrorList.Items.Item(ErrorList.SelectedIndex))
+    End Sub
+
+    Private Sub CopyAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyAll.Click
+        On Error Resume Next
+        ' With an empty list s stays Nothing, and the failing clipboard call is ignored, leaving
+        ' the clipboard unchanged. Every entry, the last included, ends with a line break.
+        Dim s As String = Nothing
+        Dim i As Short
+        For i = 0 To ErrorList.Items.Count - 1
+            s &= ErrorList.Items(i) & vbCrLf
+        Next
+        My.Computer.Clipboard.SetText(s)
+    End Sub
+
+
+End Class
