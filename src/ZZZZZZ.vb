@@ -46,6 +46,29 @@ My.Resources.Reg_Ring_Error, Nothing, Nothing)
 My.Resources.Reg_Ring_Beep, Nothing, Nothing)
     Private obj As New clsMultiThreading
     Public th1 As Thread
+    ' 显示提示信息
+    Public Sub Info(ByVal Text As String, ByVal Time As Integer)
+        Message(Text, Time, ToolTipIcon.Info, AddressOf obj.Ring)
+    End Sub
+    ' 显示错误信息
+    Public Sub Infoerr(ByVal Text As String, ByVal Time As Integer)
+        Message(Text, Time, ToolTipIcon.Error, AddressOf obj.Ringerr)
+    End Sub
+    ''' <summary>
+    ''' Shows the text as a balloon of the main window's tray icon for Time milliseconds, or in a
+    ''' message box when InfoBoxs is on. With Rings on, the sound plays on its own thread.
+    ''' </summary>
+    Private Sub Message(ByVal Text As String, ByVal Time As Integer, ByVal Icon As ToolTipIcon, ByVal Ring As ThreadStart)
+        If Settings.Default.Rings Then
+            th1 = New Thread(Ring)
+            th1.Start()
+        End If
+        If Settings.Default.InfoBoxs Then
+            MsgBox(Text, If(Icon = ToolTipIcon.Error, MsgBoxStyle.Critical, MsgBoxStyle.Information))
+        Else
+            RaAiEditMidForm.NotifyIcon.ShowBalloonTip(Time, RaAiEditMidForm.Text, Text, Icon)
+        End If
+    End Sub
     ' 获取某片段中的所有键
     Public Function GetIniAllKey(ByVal FileReader As String, ByVal Section As String) As String
         Dim Result As String = Nothing
@@ -497,6 +520,6 @@ NULLOUT:
         ' Errors are ignored from here, so a missing temp file or path does not stop loading.
         On Error Resume Next
         My.Computer.FileSystem.DeleteFile(TempPath & "\AITMP", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
-        Info(My.Resources.Info_Having_Loaded_Rules_File & My.Settings.RulesFilePth, 5000)
+        Info(My.Resources.Info_Having_Loaded_Rules_File & Settings.Default.RulesFilePth, 5000)
     End Sub
 End Module
