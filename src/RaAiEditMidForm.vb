@@ -53,7 +53,7 @@ Public Class RaAiEditMidForm
             ' Only the last path segment is compared, and the match is exact and case-sensitive.
             ' Any other name, including a different case of ai.ini, sets Yuri and is backed up as
             ' AIMD.bak.
-            If Split(FileName, "\")(UBound(Split(FileName, "\"))) = "ai.ini" Then
+            If IO.Path.GetFileName(FileName) = "ai.ini" Then
                 Yuri = False
                 ' The backup folder has one level each for year, month, day, hour, minute and
                 ' second, with no zero padding, so hour 9 gives "9". Overwrite is on, so a second
@@ -157,6 +157,8 @@ Public Class RaAiEditMidForm
         EditScriptTypes2.Text = My.Resources.Form_Mid_Menu_Edit_ScriptTypes
         EditTeamTypes2.Text = My.Resources.Form_Mid_Menu_Edit_TeamTypes
         EditAITriggerTypes2.Text = My.Resources.Form_Mid_Menu_Edit_AITriggerTypes
+        ' The information file is read first, because LoadRules takes names from it.
+        If IO.File.Exists(My.Application.Info.DirectoryPath + "\" + My.Resources.Information_File_Name) Then InfoFile = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath + "\" + My.Resources.Information_File_Name)
         ' The CSF file is loaded before the rules, the same order the CSF menu handler uses. A
         ' stored path that no longer exists is cleared and saved, so the next start does not try
         ' it again.
@@ -182,7 +184,6 @@ Public Class RaAiEditMidForm
             Info(LoadedRulesFile + vbCrLf + _
              My.Resources.Info_Information_File_Not_Exist + My.Application.Info.DirectoryPath + "\" + My.Resources.Information_File_Name, 5000)
         Else
-            InfoFile = My.Computer.FileSystem.ReadAllText(My.Application.Info.DirectoryPath + "\" + My.Resources.Information_File_Name)
             Info(LoadedRulesFile + vbCrLf + _
              My.Resources.Info_Having_Loaded_Information_File + My.Application.Info.DirectoryPath + "\" + My.Resources.Information_File_Name, 5000)
 
