@@ -523,7 +523,7 @@ Public Class AITriggerTypesForm
         End If
         ' The new entry is appended with the example value from resources. It is listed but not
         ' selected.
-        AITriggerTypes = Replace(AITriggerTypes, vbCrLf & vbCrLf, "") & vbCrLf & TableName.Text & My.Resources.AITriggerTypes_Add_Example & vbCrLf
+        AITriggerTypes = Replace(AITriggerTypes, vbCrLf & vbCrLf, vbCrLf) & vbCrLf & TableName.Text & My.Resources.AITriggerTypes_Add_Example & vbCrLf
         AITriggerTypesListBox.Items.Add(TableName.Text)
         Info(My.Resources.Info_Add_Table_Successful, 5000)
         TableName.Text = AITriggerTypesListBox.Text

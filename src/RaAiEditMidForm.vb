@@ -33,9 +33,9 @@ Public Class RaAiEditMidForm
             Info(My.Resources.Info_Loading_File + FileName, 5000)
             ' The three list sections are read first because GetPart takes each list to collect
             ' the sections it names.
-            TaskForcesList = GetIniAllValue(Data, "TaskForces")
-            ScriptTypesList = GetIniAllValue(Data, "ScriptTypes")
-            TeamTypesList = GetIniAllValue(Data, "TeamTypes")
+            TaskForcesList = GetIniAllValue(Data, "TaskForces") & vbCrLf
+            ScriptTypesList = GetIniAllValue(Data, "ScriptTypes") & vbCrLf
+            TeamTypesList = GetIniAllValue(Data, "TeamTypes") & vbCrLf
             ' AITriggerTypes and Digest are kept as whole sections rather than split into lists.
             AITriggerTypes = GetSection(Data, "AITriggerTypes", False)
             TaskForces = GetPart(Data, TaskForcesList)
