@@ -58,10 +58,10 @@ Public Class RaAiEditMidForm
                 ' The backup folder has one level each for year, month, day, hour, minute and
                 ' second, with no zero padding, so hour 9 gives "9". Overwrite is on, so a second
                 ' open within the same second replaces the backup.
-                My.Computer.FileSystem.CopyFile(FileName, Settings.Default.AutoBackPaths + "\" + Date.Now.Year.ToString + "\" + Date.Now.Month.ToString + "\" + Date.Now.Day.ToString + "\" + Date.Now.Hour.ToString + "\" + Date.Now.Minute.ToString + "\" + Date.Now.Second.ToString + "\" + "AI.bak", True)
+                If Settings.Default.AutoBacks Then My.Computer.FileSystem.CopyFile(FileName, Settings.Default.AutoBackPaths + "\" + Date.Now.Year.ToString + "\" + Date.Now.Month.ToString + "\" + Date.Now.Day.ToString + "\" + Date.Now.Hour.ToString + "\" + Date.Now.Minute.ToString + "\" + Date.Now.Second.ToString + "\" + "AI.bak", True)
             Else
                 Yuri = True
-                My.Computer.FileSystem.CopyFile(FileName, Settings.Default.AutoBackPaths + "\" + Date.Now.Year.ToString + "\" + Date.Now.Month.ToString + "\" + Date.Now.Day.ToString + "\" + Date.Now.Hour.ToString + "\" + Date.Now.Minute.ToString + "\" + Date.Now.Second.ToString + "\" + "AIMD.bak", True)
+                If Settings.Default.AutoBacks Then My.Computer.FileSystem.CopyFile(FileName, Settings.Default.AutoBackPaths + "\" + Date.Now.Year.ToString + "\" + Date.Now.Month.ToString + "\" + Date.Now.Day.ToString + "\" + Date.Now.Hour.ToString + "\" + Date.Now.Minute.ToString + "\" + Date.Now.Second.ToString + "\" + "AIMD.bak", True)
             End If
         Else
             Info(My.Resources.Info_AI_File_Not_Exist, 5000)

@@ -29,9 +29,17 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub AiIniIsTheBaseGamesFileAndEveryOpenIsBackedUp()
+    Public Sub AiIniIsTheBaseGamesFileAndOpensAreBackedUpWhenAutoBackupIsOn()
         Dim Backup As String = Path.Combine(Ui.Folder, "Backup")
         If Directory.Exists(Backup) Then Directory.Delete(Backup, True)
+        Settings.Default.AutoBacks = False
+        Try
+            Assert.False(TeamsKeepMindControl("ai.ini"))
+            Assert.True(TeamsKeepMindControl("aimd.ini"))
+            Assert.False(Directory.Exists(Backup))
+        Finally
+            Settings.Default.AutoBacks = True
+        End Try
         Assert.False(TeamsKeepMindControl("ai.ini"))
         Assert.Single(Directory.GetFiles(Backup, "AI.bak", SearchOption.AllDirectories))
         Assert.True(TeamsKeepMindControl("aimd.ini"))
