@@ -280,7 +280,7 @@ NULLOUT:
             ' AI triggers, then the rest.
             Dim Write As String = Info & vbCrLf & TaskForces & Trigger & vbCrLf & ScriptTypes & Team & vbCrLf & TeamTypes & AITriggerTypes & vbCrLf & Other
             For i = 0 To 5
-                Write = Regex.Replace(Write, "" & vbCrLf & "{2,}", "" & vbCrLf & vbCrLf)
+                Write = Regex.Replace(Write, "(" & vbCrLf & "){2,}", "" & vbCrLf & vbCrLf)
             Next
             ' Overwrites the file in Windows-1252; characters outside that code page cannot be
             ' stored.
@@ -321,7 +321,7 @@ NULLOUT:
             ListA = Nothing
             Dim Write As String = Info & vbCrLf & TaskForces & Trigger & vbCrLf & ScriptTypes & Team & vbCrLf & TeamTypes & AITriggerTypes & vbCrLf & Other
             For i = 0 To 5
-                Write = Regex.Replace(Write, "" & vbCrLf & "{2,}", "" & vbCrLf & vbCrLf)
+                Write = Regex.Replace(Write, "(" & vbCrLf & "){2,}", "" & vbCrLf & vbCrLf)
             Next
             My.Computer.FileSystem.WriteAllText(FileName, Write, False, System.Text.Encoding.GetEncoding("Windows-1252"))
             ' After this the next save needs FileName set again.

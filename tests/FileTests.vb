@@ -5,16 +5,17 @@ Public Class FileTests
         FileName = Path.Combine(Ui.Folder, "saved.ini")
         Directory.CreateDirectory(Ui.Folder)
         TaskForcesList = "[TaskForces]" & vbCrLf & "0A000001-G" & vbCrLf & vbCrLf & "0A000002-G" & vbCrLf
-        TaskForces = "[0A000001-G]" & vbCrLf & "Name=Café" & vbCrLf & vbCrLf
+        TaskForces = "[0A000001-G]" & vbCrLf & "Name=Café" & vbCrLf & vbCrLf & vbCrLf & vbCrLf
         ScriptTypesList = "[ScriptTypes]" & vbCrLf
         ScriptTypes = ""
         TeamTypesList = "[TeamTypes]" & vbCrLf & "0C000001-G" & vbCrLf
-        TeamTypes = "[0C000001-G]" & vbCrLf & "Name=T" & vbCrLf & vbCrLf
+        TeamTypes = "[0C000001-G]" & vbCrLf & "Name=T" & vbCrLf & vbCrLf & vbCrLf
         AITriggerTypes = "[AITriggerTypes]" & vbCrLf & "0D000001-G=x"
         Other = "[Digest]" & vbCrLf & "1=d"
         Dim Saver As New clsMultiThreading
         Saver.SaveFile()
-        ' A blank list line keeps its number, so 0A000002-G stays entry 2.
+        ' A blank list line keeps its number, so 0A000002-G stays entry 2. Runs of blank lines
+        ' become one.
         Assert.Equal(Join({"[TaskForces]", "0=0A000001-G", "2=0A000002-G", "", "[0A000001-G]", "Name=Café", "",
                            "[ScriptTypes]", "", "[TeamTypes]", "0=0C000001-G", "", "[0C000001-G]", "Name=T", "",
                            "[AITriggerTypes]", "0D000001-G=x", "[Digest]", "1=d"}, vbCrLf),
