@@ -667,16 +667,14 @@ L0:
     End Sub
 
     Private Sub More1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles More1.Click
-        ' Looks up the whole box text as the section name, unlike the note fields, which use only
-        ' the first word.
-        Dim ScriptString As String = GetIni(TeamTypes, TeamTypess.Text, "Script")
-        MsgBox(GetSection(TeamTypes, TeamTypess.Text, False), , "More")
+        Dim ScriptString As String = GetIni(TeamTypes, Split(TeamTypess.Text, " ")(0), "Script")
+        MsgBox(GetSection(TeamTypes, Split(TeamTypess.Text, " ")(0), False), , "More")
         MsgBox(GetSection(TaskForces, TaskForcesNote.Text, False) & vbCrLf & GetSection(ScriptTypes, ScriptString, False), , "More")
     End Sub
 
     Private Sub More2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles More2.Click
-        Dim ScriptString As String = GetIni(TeamTypes, TeamTypess2.Text, "Script")
-        MsgBox(GetSection(TeamTypes, TeamTypess2.Text, False), , "More")
+        Dim ScriptString As String = GetIni(TeamTypes, Split(TeamTypess2.Text, " ")(0), "Script")
+        MsgBox(GetSection(TeamTypes, Split(TeamTypess2.Text, " ")(0), False), , "More")
         MsgBox(GetSection(TaskForces, TaskForcesNote2.Text, False) & vbCrLf & GetSection(ScriptTypes, ScriptString, False), , "More")
     End Sub
 

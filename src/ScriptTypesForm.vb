@@ -312,7 +312,7 @@ ON_BAD:
             Exit Sub
         End If
 
-        ScriptTypesListBox.Items.Add(TableName.Text)
+        ScriptTypesListBox.Items.Add(TableName.Text & " | ")
         ScriptTypesList = ScriptTypesList & TableName.Text & vbNewLine
         ' Each new script starts as an empty section appended to the end.
         ScriptTypes = ScriptTypes & "[" & TableName.Text & "]" & vbNewLine & vbNewLine

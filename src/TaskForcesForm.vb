@@ -124,7 +124,7 @@ Public Class TaskForcesForm
         End If
 
         With TaskForcesListBox.Items
-            .Add(TableName.Text)
+            .Add(TableName.Text & " | ")
         End With
 
         ' The new ID is added to the ID list, and an empty section is appended so that Save can

@@ -88,7 +88,7 @@ Public Class TeamTypesForm
             TableName.Width = 151
             TableName.Text = "单击此处以便输入新名称"
         Else
-            TeamTypesListBox.Items.Add(TableName.Text)
+            TeamTypesListBox.Items.Add(TableName.Text & " | ")
             TeamTypesList = TeamTypesList & TableName.Text & vbCrLf
             TeamTypes = TeamTypes & vbCrLf & "[" & TableName.Text & "]" & vbCrLf
             Info(My.Resources.Info_Add_Table_Successful, 5000)
@@ -106,8 +106,8 @@ Public Class TeamTypesForm
 
     Private Sub DeleteTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteTable.Click
         ' Matching on the line break plus the name removes only a whole list entry.
-        TeamTypesList = Replace(TeamTypesList, vbCrLf & TeamTypesListBox.Text, "")
-        TeamTypes = DeleteIniApp(TeamTypes, TeamTypesListBox.Text)
+        TeamTypesList = Replace(TeamTypesList, vbCrLf & Mid(TeamTypesListBox.Text, 1, 10), "")
+        TeamTypes = DeleteIniApp(TeamTypes, Mid(TeamTypesListBox.Text, 1, 10))
         TeamTypesListBox.Items.RemoveAt(TeamTypesListBox.SelectedIndex)
     End Sub
 

@@ -148,6 +148,67 @@ Public Class EditorTests
     End Sub
 
     <Fact>
+    Public Sub DeletingATeamReadFromTheFileRemovesItsSectionAndEntry()
+        Ui.OpenAi("aimd.ini")
+        Ui.Run(Sub()
+                   My.Forms.RaAiEditMidForm.EditTeamTypes2.PerformClick()
+                   With My.Forms.TeamTypesForm
+                       .TeamTypesListBox.SelectedIndex = 1
+                       .DeleteTable.PerformClick()
+                       Assert.Equal({"0C000001-G | Rifle Team"}, .TeamTypesListBox.Items.Cast(Of String)())
+                       .Close()
+                   End With
+               End Sub)
+        Assert.Equal(Join({"[TeamTypes]", "0C000001-G", ""}, vbCrLf), TeamTypesList)
+        Assert.Null(GetSection(TeamTypes, "0C000002-G"))
+    End Sub
+
+    <Fact>
+    Public Sub SearchAfterAnAddReportsAMissingName()
+        Ui.OpenAi("aimd.ini")
+        Ui.Said.Clear()
+        Ui.Run(Sub()
+                   My.Forms.RaAiEditMidForm.EditTaskForces2.PerformClick()
+                   My.Forms.RaAiEditMidForm.EditScriptTypes2.PerformClick()
+                   My.Forms.RaAiEditMidForm.EditTeamTypes2.PerformClick()
+                   For Each Editor As Form In {My.Forms.TaskForcesForm, My.Forms.ScriptTypesForm, My.Forms.TeamTypesForm}
+                       Editor.Controls.Find("TableName", True)(0).Text = "0E000001-G"
+                       CType(Editor.Controls.Find("AddTable", True)(0), Button).PerformClick()
+                       Editor.Controls.Find("FindBox", True)(0).Text = "Missing"
+                       Settings.Default.InfoBoxs = True
+                       Ui.Answer("OK")
+                       Try
+                           CType(Editor.Controls.Find("StartFind", True)(0), Button).PerformClick()
+                       Finally
+                           Settings.Default.InfoBoxs = False
+                       End Try
+                       Editor.Close()
+                   Next
+               End Sub)
+        Assert.Equal(Enumerable.Repeat(My.Resources.Info_Having_Not_Found & "Missing", 3), Ui.Said)
+    End Sub
+
+    <Fact>
+    Public Sub MoreShowsThePickedTeamWithItsTaskForceAndScript()
+        Ui.OpenAi("aimd.ini")
+        Ui.Said.Clear()
+        Ui.Run(Sub()
+                   My.Forms.RaAiEditMidForm.EditAITriggerTypes2.PerformClick()
+                   With My.Forms.AITriggerTypesForm
+                       .AITriggerTypesListBox.SelectedIndex = 1
+                       .TeamTypess.SelectedIndex = 0
+                       .TeamTypess2.SelectedIndex = 1
+                       Ui.Answer("OK", "OK", "OK", "OK")
+                       .More1.PerformClick()
+                       .More2.PerformClick()
+                       .Close()
+                   End With
+               End Sub)
+        Dim Shown As String() = {GetSection(TeamTypes, "0C000001-G"), GetSection(TaskForces, "0A000001-G") & vbCrLf & GetSection(ScriptTypes, "0B000001-G")}
+        Assert.Equal(Shown.Concat(Shown), Ui.Said)
+    End Sub
+
+    <Fact>
     Public Sub FindListsTheTeamsOfAScriptOrTaskForceAndOpensOne()
         Ui.OpenAi("aimd.ini")
         Dim Team As String = Nothing

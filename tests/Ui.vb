@@ -66,7 +66,12 @@ Friend Module Ui
         Tick.Start()
     End Sub
 
+    ''' <summary>The texts of the message boxes that Answer replied to, in turn.</summary>
+    Public ReadOnly Said As New List(Of String)
+
     Private Sub Press(ByVal Dialog As Form, ByVal Reply As String)
+        Dim Text As Reflection.FieldInfo = Dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If Text IsNot Nothing Then Said.Add(Text.GetValue(Dialog))
         For Each Child As Control In Dialog.Controls
             If TypeOf Child Is Button AndAlso Child.Text = Reply Then
                 CType(Child, Button).PerformClick()
