@@ -7,7 +7,7 @@ Imports System.Threading
 ''' answers their modal dialogs, and opens AI files through File > Open.
 ''' </summary>
 Friend Module Ui
-    Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "Ra2AIEdit.Tests")
+    Public ReadOnly Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "Ra2AIEdit.Tests")).FullName
     Private Invoker As Control
 
     ''' <summary>Runs Action on the forms' thread; starts the main window on first use.</summary>
@@ -25,7 +25,6 @@ Friend Module Ui
     End Sub
 
     Private Sub Start()
-        Directory.CreateDirectory(Folder)
         Dim Ready As New ManualResetEvent(False)
         Dim Loop_ As New Thread(Sub()
                                     Invoker = New Control()
