@@ -174,6 +174,7 @@ Public Class AITriggerTypesForm
         Next
         Name1.Text = ListBox.Items.Item(0)
         TeamTypess.Text = ListBox.Items(1)
+        TeamTypess_SelectedIndexChanged(sender, e)
         Country.Text = ListBox.Items(2)
         ' These assignments convert the strings to Decimal. A value outside a control's range
         ' throws: Mode allows 0-5, Number 0-255, and the weights 0-5000.
@@ -214,6 +215,7 @@ Public Class AITriggerTypesForm
             Defend.CheckState = CheckState.Checked
         End If
         TeamTypess2.Text = ListBox.Items(16)
+        ConnectedTeamTypes_SelectedIndexChanged(sender, e)
         If ListBox.Items.Item(17) = "0" Then
             Easy.CheckState = CheckState.Unchecked
         End If
@@ -591,17 +593,17 @@ Public Class AITriggerTypesForm
     End Sub
 
     ''' <summary>
-    ''' Opens the team editor and runs its search with this box's text.
+    ''' Opens the team editor and runs its search with the first word (the ID) of this box's text.
     ''' </summary>
     Private Sub Label1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label1.DoubleClick
         RaAiEditMidForm.EditTeamTypes_Click(sender, e)
-        TeamTypesForm.FindBox.Text = TeamTypess.Text
+        TeamTypesForm.FindBox.Text = Split(TeamTypess.Text, " ")(0)
         TeamTypesForm.StartFind_Click(sender, e)
     End Sub
 
     Private Sub Label15_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Label15.DoubleClick
         RaAiEditMidForm.EditTeamTypes_Click(sender, e)
-        TeamTypesForm.FindBox.Text = TeamTypess2.Text
+        TeamTypesForm.FindBox.Text = Split(TeamTypess2.Text, " ")(0)
         TeamTypesForm.StartFind_Click(sender, e)
     End Sub
 

@@ -189,23 +189,32 @@ Public Class EditorTests
     End Sub
 
     <Fact>
-    Public Sub MoreShowsThePickedTeamWithItsTaskForceAndScript()
-        Ui.OpenAi("aimd.ini")
+    Public Sub TeamNotesFollowTheTriggerAndMoreAndTheLabelShowThePickedTeam()
+        Ui.OpenAi("aimd.ini", Replace(Ui.Sample, "1,0,1,0,<none>", "1,0,1,0,0C000002-G"))
         Ui.Said.Clear()
+        Dim Shown As String() = {GetSection(TeamTypes, "0C000001-G"), GetSection(TaskForces, "0A000001-G") & vbCrLf & GetSection(ScriptTypes, "0B000001-G")}
+        Dim Team As String = Nothing
         Ui.Run(Sub()
                    My.Forms.RaAiEditMidForm.EditAITriggerTypes2.PerformClick()
                    With My.Forms.AITriggerTypesForm
+                       .AITriggerTypesListBox.SelectedIndex = 0
+                       Assert.Equal({"Rifle Team", "0A000001-G", "Broken Team", "0A000009-G"}, {.TeamTypesNote.Text, .TaskForcesNote.Text, .TeamTypesNote2.Text, .TaskForcesNote2.Text})
+                       Assert.True(.More2.Enabled)
                        .AITriggerTypesListBox.SelectedIndex = 1
+                       Assert.False(.More2.Enabled)
                        .TeamTypess.SelectedIndex = 0
                        .TeamTypess2.SelectedIndex = 1
                        Ui.Answer("OK", "OK", "OK", "OK")
                        .More1.PerformClick()
                        .More2.PerformClick()
+                       GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(.Label1, {EventArgs.Empty})
                        .Close()
                    End With
+                   Team = My.Forms.TeamTypesForm.TableName.Text
+                   My.Forms.TeamTypesForm.Close()
                End Sub)
-        Dim Shown As String() = {GetSection(TeamTypes, "0C000001-G"), GetSection(TaskForces, "0A000001-G") & vbCrLf & GetSection(ScriptTypes, "0B000001-G")}
         Assert.Equal(Shown.Concat(Shown), Ui.Said)
+        Assert.Equal("0C000001-G", Team)
     End Sub
 
     <Fact>
