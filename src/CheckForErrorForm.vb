@@ -1,6 +1,8 @@
 Public Class CheckForErrorForm
 
     Public Check As Threading.Thread
+    ' The form's thread, through which the scan thread changes the label, list and buttons.
+    Private FormThread As Threading.SynchronizationContext
 
     Private Sub CheckErrorForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Stops the scan so it no longer writes to this form after closing.
@@ -8,9 +10,7 @@ Public Class CheckForErrorForm
     End Sub
 
     Private Sub CheckError_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' The scan thread writes to the label, list and buttons directly; this stops WinForms from
-        ' throwing on those cross-thread writes.
-        System.Windows.Forms.Control.CheckForIllegalCrossThreadCalls = False
+        FormThread = Threading.SynchronizationContext.Current
 
         'Fix PrintScreen Error
         MinimumSize = Size
@@ -32,8 +32,10 @@ Public Class CheckForErrorForm
     Private Sub CheckError()
         ' Both buttons stay disabled until the whole scan ends, so a rerun cannot be started
         ' mid-scan.
-        CopyAll.Enabled = False
-        Brush.Enabled = False
+        FormThread.Send(Sub()
+                            CopyAll.Enabled = False
+                            Brush.Enabled = False
+                        End Sub, Nothing)
 
         'AITriggerType
         Dim num As Long
@@ -42,7 +44,8 @@ Public Class CheckForErrorForm
         Dim AITriggerTypeText As String
         Dim AITriggerTypename As String
         Dim i As Long
-        With ErrorList.Items
+        ' .Add is this form's Add, which puts the line into ErrorList on the form's thread.
+        With Me
             If ZZZZZZ.RilesFileUnit Is Nothing Then
                 .Add(My.Resources.CheckForError_Info_No_Rules)
             End If
@@ -52,8 +55,7 @@ Public Class CheckForErrorForm
             ' Element 0 of each split list is never checked; scanning starts at 1.
             For i = 1 To num
                 AITriggerTypename = Split(AITriggerTypes(i), "=")(0)
-                ' With UBound 9 the total shown is 7.
-                Label1.Text = Replace(Replace(Replace(My.Resources.CheckForError_Check_AITriggerType, "%1", i.ToString), "%2", AITriggerTypename), "%3", (num - 2).ToString)
+                FormThread.Send(Sub() Label1.Text = Replace(Replace(Replace(My.Resources.CheckForError_Check_AITriggerType, "%1", i.ToString), "%2", AITriggerTypename), "%3", num.ToString), Nothing)
                 AITriggerTypeText = AITriggerTypes(i).Trim
                 If AITriggerTypeText <> "" Then
                     Try
@@ -62,7 +64,7 @@ Public Class CheckForErrorForm
                         ' entries.
                         AITriggerType = Split(AITriggerTypeText, ",")
                         'TeamTypes
-                        If ZZZZZZ.TeamTypesList.IndexOf(AITriggerType(1).Trim) = -1 Then
+                        If ZZZZZZ.TeamTypesList.IndexOf(vbCrLf & AITriggerType(1).Trim & vbCrLf) = -1 Then
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_AITriggerType_TeamTypes_Not_Exist, "%1", AITriggerTypename), "%2", AITriggerType(1)))
                         End If
                         'Trigger
@@ -70,7 +72,7 @@ Public Class CheckForErrorForm
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_AITriggerType_Trigger_Wrong, "%1", AITriggerTypename), "%2", AITriggerType(4)))
                         End If
                         'TeamTypes2
-                        If ZZZZZZ.TeamTypesList.IndexOf(AITriggerType(14).Trim) = -1 And AITriggerType(14).Trim <> "<none>" Then
+                        If ZZZZZZ.TeamTypesList.IndexOf(vbCrLf & AITriggerType(14).Trim & vbCrLf) = -1 And AITriggerType(14).Trim <> "<none>" Then
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_AITriggerType_TeamTypes2_Not_Exist, "%1", AITriggerTypename), "%2", AITriggerType(14)))
                         End If
                         'Country
@@ -95,7 +97,7 @@ Public Class CheckForErrorForm
             Dim TeamType As String
             num = UBound(TeamTypes)
             For i = 1 To num
-                Label1.Text = Replace(Replace(Replace(My.Resources.CheckForError_Check_TeamType, "%1", i.ToString), "%2", TeamTypes(i)), "%3", (num - 2).ToString)
+                FormThread.Send(Sub() Label1.Text = Replace(Replace(Replace(My.Resources.CheckForError_Check_TeamType, "%1", i.ToString), "%2", TeamTypes(i)), "%3", num.ToString), Nothing)
                 TeamType = TeamTypes(i).Trim
                 If TeamType <> "" Then
                     Try
@@ -109,12 +111,12 @@ Public Class CheckForErrorForm
                         End If
                         'Script
                         AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "Script")
-                        If ZZZZZZ.ScriptTypesList.IndexOf(AITriggerTypeText) = -1 Then
+                        If ZZZZZZ.ScriptTypesList.IndexOf(vbCrLf & AITriggerTypeText & vbCrLf) = -1 Then
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_TeamType_Script_Not_Exist, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
                         End If
                         'TaskForce
                         AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "TaskForce")
-                        If ZZZZZZ.TaskForcesList.IndexOf(AITriggerTypeText) = -1 Then
+                        If ZZZZZZ.TaskForcesList.IndexOf(vbCrLf & AITriggerTypeText & vbCrLf) = -1 Then
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_TeamType_TaskForce_Not_Exist, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
                         End If
                         'House
@@ -169,7 +171,7 @@ Public Class CheckForErrorForm
             Dim RilesFileString As String = Join(ZZZZZZ.RilesFileUnit, vbCrLf)
             Dim Index As Short = 0
             For i = 1 To num
-                Label1.Text = Replace(Replace(Replace(My.Resources.CheckForError_Check_TaskForce, "%1", i.ToString), "%2", TaskForces(i)), "%3", (num - 2).ToString)
+                FormThread.Send(Sub() Label1.Text = Replace(Replace(Replace(My.Resources.CheckForError_Check_TaskForce, "%1", i.ToString), "%2", TaskForces(i)), "%3", num.ToString), Nothing)
                 TaskForce = TaskForces(i).Trim
                 If TaskForce <> "" Then
                     Try
@@ -209,10 +211,15 @@ Public Class CheckForErrorForm
         End With
 
         'Finish
-        Label1.Text = Replace(My.Resources.CheckForError_Check_Finish, "%1", ErrorList.Items.Count.ToString)
+        FormThread.Send(Sub()
+                            Label1.Text = Replace(My.Resources.CheckForError_Check_Finish, "%1", ErrorList.Items.Count.ToString)
+                            CopyAll.Enabled = True
+                            Brush.Enabled = True
+                        End Sub, Nothing)
+    End Sub
 
-        CopyAll.Enabled = True
-        Brush.Enabled = True
+    Private Sub Add(ByVal Text As String)
+        FormThread.Send(Sub() ErrorList.Items.Add(Text), Nothing)
     End Sub
 
     Private Sub Brush_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Brush.Click

@@ -12,7 +12,10 @@ Public Class RaAiEditMidForm
             ' answer is Yes, No or Cancel. No falls through and opens a new file without saving.
             result = MsgBox(My.Resources.Prompt_Sure_to_save, MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Question)
             If result = MsgBoxResult.Yes Then
-                SaveToolStripButton_Click(sender, e)
+                ' Saved on this thread, so the file is written before the next one replaces
+                ' FileName and the sections.
+                Dim InputFileName As New clsMultiThreading
+                InputFileName.SaveFile()
             End If
             If result = MsgBoxResult.Cancel Then
                 Exit Sub

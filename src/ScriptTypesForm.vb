@@ -131,18 +131,17 @@ Public Class ScriptTypesForm
         End If
 
         On Error Resume Next
-        ' List items read "ID | Name", and the first 10 characters are taken as the ID (TableName
-        ' allows at most 10). If the item text is shorter, Substring throws and Resume Next leaves
-        ' TableName unchanged.
-        TableName.Text = ScriptTypesListBox.Text.Substring(0, 10)
+        ' List items read "ID | Name", and the text before " | " is taken as the ID, so an ID of
+        ' fewer than 10 characters is read whole.
+        TableName.Text = Split(ScriptTypesListBox.Text, " | ")(0)
 
         Name1.Text = GetIni(ScriptTypes, TableName.Text, "Name")
         ScriptBox.Items.Clear()
 
         Dim i As Short
-        ' Only keys 0 to 20 are read and empty ones are skipped, so the next save renumbers the
-        ' actions from 0 with no gaps.
-        For i = 0 To 20
+        ' Keys 0 up to the section's line count are read and empty ones are skipped, so the next
+        ' save renumbers the actions from 0 with no gaps.
+        For i = 0 To UBound(Split(GetSection(ScriptTypes, TableName.Text), vbNewLine))
             If GetIni(ScriptTypes, TableName.Text, CStr(i)) <> "" Then
                 ScriptBox.Items.Add(GetIni(ScriptTypes, TableName.Text, CStr(i)))
             End If
@@ -317,14 +316,14 @@ ON_BAD:
         ' Each new script starts as an empty section appended to the end.
         ScriptTypes = ScriptTypes & "[" & TableName.Text & "]" & vbNewLine & vbNewLine
         Info(My.Resources.Resources.Info_Add_Table_Successful, 5000)
-        TableName.Text = ScriptTypesListBox.Text
+        TableName.Text = Split(ScriptTypesListBox.Text, " | ")(0)
 
     End Sub
 
     Private Sub DeleteTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteTable.Click
-
-        ScriptTypesList = Replace(ScriptTypesList, (vbNewLine & ScriptTypesListBox.Text.Substring(0, 10)), "")
-        ScriptTypes = DeleteIniApp(ScriptTypes, Me.ScriptTypesListBox.Text.Substring(0, 10))
+        If ScriptTypesListBox.SelectedIndex < 0 Then Exit Sub
+        ScriptTypesList = Replace(ScriptTypesList, (vbNewLine & Split(ScriptTypesListBox.Text, " | ")(0)), "")
+        ScriptTypes = DeleteIniApp(ScriptTypes, Split(Me.ScriptTypesListBox.Text, " | ")(0))
         ScriptTypesListBox.Items.RemoveAt(ScriptTypesListBox.SelectedIndex)
     End Sub
 
@@ -367,8 +366,8 @@ ON_BAD:
 
         On Error Resume Next
 
-        ' Keeps the 10-character ID prefix and replaces only the name part of the list text.
-        ScriptTypesListBox.Items.Item(ScriptTypesListBox.SelectedIndex) = Mid(ScriptTypesListBox.Items.Item(ScriptTypesListBox.SelectedIndex), 1, 10) & " | " & Name1.Text
+        ' Keeps the ID before " | " and replaces only the name part of the list text.
+        ScriptTypesListBox.Items.Item(ScriptTypesListBox.SelectedIndex) = Split(ScriptTypesListBox.Items.Item(ScriptTypesListBox.SelectedIndex), " | ")(0) & " | " & Name1.Text
 
 
     End Sub

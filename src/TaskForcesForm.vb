@@ -1,10 +1,10 @@
 Public Class TaskForcesForm
     ''' <summary>
-    ''' Each "ID name" line of RilesFileUnit becomes "ID=name" under a [Unit] header, so
-    ''' GetIni(Unit_, "Unit", ID) can look up a unit's display name. This runs when the form is
-    ''' constructed, before Load.
+    ''' Each "ID name" line of RilesFileUnit becomes "ID=name" under a [Unit] header, only its
+    ''' first space turning into "=", so GetIni(Unit_, "Unit", ID) can look up a unit's display
+    ''' name. This runs when the form is constructed, before Load.
     ''' </summary>
-    Dim Unit_ As String = "[Unit]" & vbCrLf & Replace(Join(RilesFileUnit, vbCrLf), " ", "=")
+    Dim Unit_ As String = System.Text.RegularExpressions.Regex.Replace("[Unit]" & vbCrLf & Join(RilesFileUnit, vbCrLf), "(?m)^([^ \r\n]*) ", "$1=")
     Private Sub TaskForcesForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         ' Saving on close keeps the edits to the table still on screen.
         Call Save_Click(sender, e)
@@ -70,9 +70,8 @@ Public Class TaskForcesForm
         ' than the one just selected.
         If AutoSave.Checked = True Then Save_Click(sender, e)
 
-        ' Items read "ID | Name", and TableName allows at most 10 characters, so the first 10
-        ' characters are taken as the table ID.
-        TableName.Text = Mid(TaskForcesListBox.Text, 1, 10)
+        ' Items read "ID | Name", so the text before " | " is taken as the table ID.
+        TableName.Text = Split(TaskForcesListBox.Text, " | ")(0)
         Name1.Text = GetIni(TaskForces, TableName.Text, "Name")
         UnitListBox.Items.Clear()
         ' Only unit keys 0 through 20 are read. Each value is "count,unitID", and the unit's name
@@ -133,7 +132,7 @@ Public Class TaskForcesForm
         TaskForces &= "[" & TableName.Text & "]" & vbCrLf & vbCrLf
 
         Info(My.Resources.Info_Add_Table_Successful, 5000)
-        TableName.Text = TaskForcesListBox.Text
+        TableName.Text = Split(TaskForcesListBox.Text, " | ")(0)
     End Sub
     
     Private Sub Typec_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Typec.SelectedIndexChanged
@@ -171,8 +170,8 @@ Public Class TaskForcesForm
 
     Private Sub DeleteTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteTable.Click
         If TaskForcesListBox.SelectedIndex < 0 Then Exit Sub
-        TaskForcesList = Replace(TaskForcesList, vbCrLf & Mid(TaskForcesListBox.Text, 1, 10), "")
-        TaskForces = DeleteIniApp(TaskForces, Mid(TaskForcesListBox.Text, 1, 10))
+        TaskForcesList = Replace(TaskForcesList, vbCrLf & Split(TaskForcesListBox.Text, " | ")(0), "")
+        TaskForces = DeleteIniApp(TaskForces, Split(TaskForcesListBox.Text, " | ")(0))
 
         TaskForcesListBox.Items.RemoveAt(TaskForcesListBox.SelectedIndex)
     End Sub
@@ -204,7 +203,7 @@ Public Class TaskForcesForm
 
     Private Sub Name1_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Name1.LostFocus
         On Error Resume Next
-        TaskForcesListBox.Items(TaskForcesListBox.SelectedIndex) = Mid(TaskForcesListBox.Items(TaskForcesListBox.SelectedIndex), 1, 10) & " | " & Name1.Text
+        TaskForcesListBox.Items(TaskForcesListBox.SelectedIndex) = Split(TaskForcesListBox.Items(TaskForcesListBox.SelectedIndex), " | ")(0) & " | " & Name1.Text
     End Sub
 
     Private Sub Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Save.Click

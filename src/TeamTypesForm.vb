@@ -57,9 +57,9 @@ Public Class TeamTypesForm
         ' selected team's name, not the new one.
         If AutoSave.Checked Then Save_Click(sender, e)
         Dim Num1 As Short
-        ' The first 10 characters are taken as the section name, which matches TableName's
-        ' MaxLength of 10.
-        Dim TempStr As String = TeamTypesListBox.Text.Substring(0, 10)         'GetIni函数可用字符为10个,赋值效率更高
+        ' The text before " | " is taken as the section name, so an ID shorter than TableName's
+        ' MaxLength of 10 is read whole.
+        Dim TempStr As String = Split(TeamTypesListBox.Text, " | ")(0)
         TableName.Text = TempStr
         For Num1 = 0 To TeamTypesSet.Items.Count - 1
             TeamTypesSet.Items(Num1).SubItems.Item(1).Text = GetIni(TeamTypes, TempStr, TeamTypesSet.Items(Num1).Text)
@@ -92,7 +92,7 @@ Public Class TeamTypesForm
             TeamTypesList = TeamTypesList & TableName.Text & vbCrLf
             TeamTypes = TeamTypes & vbCrLf & "[" & TableName.Text & "]" & vbCrLf
             Info(My.Resources.Info_Add_Table_Successful, 5000)
-            TableName.Text = TeamTypesListBox.Text
+            TableName.Text = Split(TeamTypesListBox.Text, " | ")(0)
         End If
     End Sub
 
@@ -105,9 +105,10 @@ Public Class TeamTypesForm
     End Sub
 
     Private Sub DeleteTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteTable.Click
+        If TeamTypesListBox.SelectedIndex < 0 Then Exit Sub
         ' Matching on the line break plus the name removes only a whole list entry.
-        TeamTypesList = Replace(TeamTypesList, vbCrLf & Mid(TeamTypesListBox.Text, 1, 10), "")
-        TeamTypes = DeleteIniApp(TeamTypes, Mid(TeamTypesListBox.Text, 1, 10))
+        TeamTypesList = Replace(TeamTypesList, vbCrLf & Split(TeamTypesListBox.Text, " | ")(0), "")
+        TeamTypes = DeleteIniApp(TeamTypes, Split(TeamTypesListBox.Text, " | ")(0))
         TeamTypesListBox.Items.RemoveAt(TeamTypesListBox.SelectedIndex)
     End Sub
 

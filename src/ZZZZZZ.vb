@@ -186,9 +186,8 @@ NULLOUT:
         End If
         KE = InStr(KA + 1, FileReader, vbCrLf, CompareMethod.Text)
         If KE <= 0 Then KE = (FileReader.Length + 1)
-        ' Replaces the whole old Key=Value line; any identical line elsewhere changes too. Every
-        ' path returns True.
-        FileReader = Replace(FileReader, Mid(FileReader, KA + vbCrLf.Length, KE - vbCrLf.Length - KA), KeyName & "=" & Value)
+        ' Replaces the old Key=Value line of this section only. Every path returns True.
+        FileReader = Mid(FileReader, 1, KA + 1) & KeyName & "=" & Value & Mid(FileReader, KE)
         Return True
     End Function
     ' 删除整个大段
@@ -359,9 +358,9 @@ NULLOUT:
         ' Every item must contain '|', or Split(...)(1) throws. Int16 limits the loop to 32767
         ' items.
         For i = 0 To ListBox.Items.Count - 1
-            ' Only the search text is upper-cased, so this branch matches only upper-case item
-            ' prefixes of at most ten characters.
-            If UCase(FindTextBox.Text.Trim) = Mid(ListBox.Items(i), 1, 10) Then
+            ' Only the search text is upper-cased, so this branch matches only an upper-case item
+            ' ID, the text before " | ".
+            If UCase(FindTextBox.Text.Trim) = Split(ListBox.Items(i), " | ")(0) Then
                 FindTextBox.Items.Add(FindTextBox.Text.Trim)
                 Info(My.Resources.Info_Having_Found_Note & FindTextBox.Text.Trim, 5000)
                 ListBox.SelectedIndex = i

@@ -80,6 +80,30 @@ Public Class EditorTests
                End Sub)
         Assert.Equal(Join({"[0B000001-G]", "Name=Attack Base", "0=5,30", "1=0,2", "2=49,0", "3=6,1"}, vbCrLf),
                      GetSection(ScriptTypes, "0B000001-G"))
+        ' Delete with nothing selected, a script added under a short name, and a script of more
+        ' than 21 actions saved, selected again and saved.
+        Ui.Run(Sub()
+                   My.Forms.RaAiEditMidForm.EditScriptTypes2.PerformClick()
+                   With My.Forms.ScriptTypesForm
+                       .TableName.Text = "AB-G"
+                       .DeleteTable.PerformClick()
+                       .AddTable.PerformClick()
+                       .ScriptTypesListBox.SelectedIndex = 1
+                       Assert.Equal("AB-G", .TableName.Text)
+                       .ScriptTypesListBox.SelectedIndex = 0
+                       .CommandA.Text = "0"
+                       .CommandB.Text = "2"
+                       For Action As Integer = 4 To 21
+                           .AddUnit.PerformClick()
+                       Next
+                       .ScriptTypesListBox.SelectedIndex = 1
+                       .ScriptTypesListBox.SelectedIndex = 0
+                       Assert.Equal(22, .ScriptBox.Items.Count)
+                       .Close()
+                   End With
+               End Sub)
+        Assert.Equal(Join({"[ScriptTypes]", "0B000001-G", "AB-G", ""}, vbCrLf), ScriptTypesList)
+        Assert.Equal("0,2", GetIni(ScriptTypes, "0B000001-G", "21"))
     End Sub
 
     <Fact>
@@ -148,18 +172,25 @@ Public Class EditorTests
     End Sub
 
     <Fact>
-    Public Sub DeletingATeamReadFromTheFileRemovesItsSectionAndEntry()
+    Public Sub DeletingATeamRemovesItsSectionAndEntryOnlyWhenOneIsSelected()
         Ui.OpenAi("aimd.ini")
         Ui.Run(Sub()
                    My.Forms.RaAiEditMidForm.EditTeamTypes2.PerformClick()
                    With My.Forms.TeamTypesForm
+                       ' Nothing is selected yet, so Delete removes nothing.
+                       .TableName.Text = "AB-G"
+                       .DeleteTable.PerformClick()
+                       ' A team added under a short name is selected by its whole ID.
+                       .AddTable.PerformClick()
+                       .TeamTypesListBox.SelectedIndex = 2
+                       Assert.Equal("AB-G", .TableName.Text)
                        .TeamTypesListBox.SelectedIndex = 1
                        .DeleteTable.PerformClick()
-                       Assert.Equal({"0C000001-G | Rifle Team"}, .TeamTypesListBox.Items.Cast(Of String)())
+                       Assert.Equal({"0C000001-G | Rifle Team", "AB-G | "}, .TeamTypesListBox.Items.Cast(Of String)())
                        .Close()
                    End With
                End Sub)
-        Assert.Equal(Join({"[TeamTypes]", "0C000001-G", ""}, vbCrLf), TeamTypesList)
+        Assert.Equal(Join({"[TeamTypes]", "0C000001-G", "AB-G", ""}, vbCrLf), TeamTypesList)
         Assert.Null(GetSection(TeamTypes, "0C000002-G"))
     End Sub
 
@@ -249,7 +280,9 @@ Public Class EditorTests
         Ui.LoadRulesFile()
         Ui.OpenAi("aimd.ini")
         Dim Check As Threading.Thread = Nothing
+        Dim Writers As New List(Of Threading.Thread)
         Ui.Run(Sub()
+                   AddHandler My.Forms.CheckForErrorForm.Label1.TextChanged, Sub() Writers.Add(Threading.Thread.CurrentThread)
                    My.Forms.RaAiEditMidForm.ToolCheckError.PerformClick()
                    Check = My.Forms.CheckForErrorForm.Check
                End Sub)
@@ -264,5 +297,7 @@ Public Class EditorTests
                       Replace(Replace(My.Resources.CheckForError_Info_Error_TeamType_Script_Not_Exist, "%1", "0C000002-G"), "%2", "0B000009-G"),
                       Replace(Replace(My.Resources.CheckForError_Info_Error_TeamType_TaskForce_Not_Exist, "%1", "0C000002-G"), "%2", "0A000009-G"),
                       Replace(Replace(My.Resources.CheckForError_Info_Error_TaskForce_Unit, "%1", "0A000002-G"), "%2", "ZZZZ")}, Found)
+        ' The scan thread changed the form's label only through the form's own thread.
+        Assert.DoesNotContain(Check, Writers)
     End Sub
 End Class

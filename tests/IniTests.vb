@@ -26,11 +26,12 @@ Public Class IniTests
 
     <Fact>
     Public Sub SetIniReplacesAddsAndAppends()
-        Dim Text As String = Lines("[A]", "k=1", "", "[B]", "k=2")
+        ' [A] holds the same k=2 line as [B], which only [B] changes.
+        Dim Text As String = Lines("[A]", "k=2", "", "[B]", "k=2")
         SetINI(Text, "B", "k", "5")
         SetINI(Text, "A", "n", "6")
         SetINI(Text, "C", "k", "7")
-        Assert.Equal(Lines("[A]", "k=1", "n=6", "", "[B]", "k=5", "[C]", "k=7"), Text)
+        Assert.Equal(Lines("[A]", "k=2", "n=6", "", "[B]", "k=5", "[C]", "k=7"), Text)
     End Sub
 
     <Fact>
