@@ -39,14 +39,14 @@ Public Class CheckForErrorForm
 
         'AITriggerType
         Dim num As Long
-        Dim AITriggerTypes() As String = Split(ZZZZZZ.AITriggerTypes, vbCrLf)
+        Dim AITriggerTypes() As String = Split(Common.AITriggerTypes, vbCrLf)
         Dim AITriggerType() As String
         Dim AITriggerTypeText As String
         Dim AITriggerTypename As String
         Dim i As Long
         ' .Add is this form's Add, which puts the line into ErrorList on the form's thread.
         With Me
-            If ZZZZZZ.RilesFileUnit Is Nothing Then
+            If Common.RilesFileUnit Is Nothing Then
                 .Add(My.Resources.CheckForError_Info_No_Rules)
             End If
 
@@ -64,7 +64,7 @@ Public Class CheckForErrorForm
                         ' entries.
                         AITriggerType = Split(AITriggerTypeText, ",")
                         'TeamTypes
-                        If ZZZZZZ.TeamTypesList.IndexOf(vbCrLf & AITriggerType(1).Trim & vbCrLf) = -1 Then
+                        If Common.TeamTypesList.IndexOf(vbCrLf & AITriggerType(1).Trim & vbCrLf) = -1 Then
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_AITriggerType_TeamTypes_Not_Exist, "%1", AITriggerTypename), "%2", AITriggerType(1)))
                         End If
                         'Trigger
@@ -72,12 +72,12 @@ Public Class CheckForErrorForm
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_AITriggerType_Trigger_Wrong, "%1", AITriggerTypename), "%2", AITriggerType(4)))
                         End If
                         'TeamTypes2
-                        If ZZZZZZ.TeamTypesList.IndexOf(vbCrLf & AITriggerType(14).Trim & vbCrLf) = -1 And AITriggerType(14).Trim <> "<none>" Then
+                        If Common.TeamTypesList.IndexOf(vbCrLf & AITriggerType(14).Trim & vbCrLf) = -1 And AITriggerType(14).Trim <> "<none>" Then
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_AITriggerType_TeamTypes2_Not_Exist, "%1", AITriggerTypename), "%2", AITriggerType(14)))
                         End If
                         'Country
-                        If ZZZZZZ.RilesFileUnit IsNot Nothing Then
-                            If Array.IndexOf(ZZZZZZ.RilesFileCountries, AITriggerType(2).Trim) = -1 Then
+                        If Common.RilesFileUnit IsNot Nothing Then
+                            If Array.IndexOf(Common.RilesFileCountries, AITriggerType(2).Trim) = -1 Then
                                 .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_AITriggerType_Country_Not_Exist, "%1", AITriggerTypename), "%2", AITriggerType(2)))
                             End If
                         End If
@@ -93,7 +93,7 @@ Public Class CheckForErrorForm
 
             'TeamType
             Dim TeamTypes As String()
-            TeamTypes = Split(ZZZZZZ.TeamTypesList, vbCrLf)
+            TeamTypes = Split(Common.TeamTypesList, vbCrLf)
             Dim TeamType As String
             num = UBound(TeamTypes)
             For i = 1 To num
@@ -102,7 +102,7 @@ Public Class CheckForErrorForm
                 If TeamType <> "" Then
                     Try
                         'VeteranLevel
-                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "VeteranLevel")
+                        AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "VeteranLevel")
                         ' A non-numeric or empty VeteranLevel cannot be compared with the number 1
                         ' and throws, so the team is reported as unknown and its later checks are
                         ' skipped.
@@ -110,42 +110,42 @@ Public Class CheckForErrorForm
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_VeteranLevel, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
                         End If
                         'Script
-                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "Script")
-                        If ZZZZZZ.ScriptTypesList.IndexOf(vbCrLf & AITriggerTypeText & vbCrLf) = -1 Then
+                        AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "Script")
+                        If Common.ScriptTypesList.IndexOf(vbCrLf & AITriggerTypeText & vbCrLf) = -1 Then
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_TeamType_Script_Not_Exist, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
                         End If
                         'TaskForce
-                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "TaskForce")
-                        If ZZZZZZ.TaskForcesList.IndexOf(vbCrLf & AITriggerTypeText & vbCrLf) = -1 Then
+                        AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "TaskForce")
+                        If Common.TaskForcesList.IndexOf(vbCrLf & AITriggerTypeText & vbCrLf) = -1 Then
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_TeamType_TaskForce_Not_Exist, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
                         End If
                         'House
-                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "House")
+                        AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "House")
                         If AITriggerTypeText = "Nod" Or AITriggerTypeText = "GDI" Then
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_House_Maybe_TS, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
                         ElseIf AITriggerTypeText <> "<none>" Then
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_House, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
                         End If
                         'Droppod
-                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "Droppod")
+                        AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "Droppod")
                         ' Any value other than exactly "no" warns, including an empty one.
                         If AITriggerTypeText <> "no" Then
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_Droppod, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
                         End If
                         'OnTransOnly
-                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "OnTransOnly")
+                        AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "OnTransOnly")
                         If AITriggerTypeText <> "no" Then
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_OnTransOnly, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
                         End If
                         'IonImmune
-                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "IonImmune")
+                        AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "IonImmune")
                         If AITriggerTypeText <> "no" Then
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_IonImmune, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
                         End If
 
-                        If ZZZZZZ.Yuri Then
+                        If Common.Yuri Then
                             'MindControlDecision
-                            AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TeamTypes, TeamTypes(i), "MindControlDecision")
+                            AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "MindControlDecision")
                             ' Non-numeric text throws here and is reported as unknown; 0 to 5
                             ' inclusive passes.
                             If AITriggerTypeText < 0 Or AITriggerTypeText > 5 Then
@@ -164,11 +164,11 @@ Public Class CheckForErrorForm
 
             'TaskForce
             Dim TaskForces As String()
-            TaskForces = Split(ZZZZZZ.TaskForcesList, vbCrLf)
+            TaskForces = Split(Common.TaskForcesList, vbCrLf)
             Dim TaskForce As String
             num = UBound(TaskForces)
             ' Joined once so each unit lookup is one string search.
-            Dim RilesFileString As String = Join(ZZZZZZ.RilesFileUnit, vbCrLf)
+            Dim RilesFileString As String = Join(Common.RilesFileUnit, vbCrLf)
             Dim Index As Short = 0
             For i = 1 To num
                 FormThread.Send(Sub() Label1.Text = Replace(Replace(Replace(My.Resources.CheckForError_Check_TaskForce, "%1", i.ToString), "%2", TaskForces(i)), "%3", num.ToString), Nothing)
@@ -176,18 +176,18 @@ Public Class CheckForErrorForm
                 If TaskForce <> "" Then
                     Try
                         'Group
-                        AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TaskForces, TaskForce, "Group")
+                        AITriggerTypeText = Common.GetIni(Common.TaskForces, TaskForce, "Group")
                         If AITriggerTypeText <> "-1" Then
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TaskForce_Group, "%1", TaskForces(i)), "%2", AITriggerTypeText))
                         End If
 
-                        If ZZZZZZ.RilesFileUnit IsNot Nothing Then
+                        If Common.RilesFileUnit IsNot Nothing Then
                             Index = 0
                             ' Slots "0" to "20" are all read, 21 in total; empty slots are skipped
                             ' without stopping the loop.
                             Do
                                 'Unit
-                                AITriggerTypeText = ZZZZZZ.GetIni(ZZZZZZ.TaskForces, TaskForce, Index.ToString)
+                                AITriggerTypeText = Common.GetIni(Common.TaskForces, TaskForce, Index.ToString)
                                 If AITriggerTypeText <> "" Then
                                     ' Each slot holds "count,unit"; "2,E1" gives "E1". A slot
                                     ' without a comma throws and ends this task force's slot

@@ -1,4 +1,3 @@
-Imports Ra2AIEdit.ZZZZZZ
 Public Class FindFrm
 
     Private Sub ScriptTypesStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScriptTypesStart.Click

@@ -82,24 +82,24 @@ Public Class OptionForm
         End If
 
         If RulesFilePath.Text <> "" Then
-            ZZZZZZ.Info(My.Resources.Info_Loading_File, 5000)
+            Common.Info(My.Resources.Info_Loading_File, 5000)
             ' The language file is loaded only when its path is non-empty, and before the rules
             ' file.
             If CSFFilePath.Text <> "" Then
-                ZZZZZZ.LoadCSF(CSFFilePath.Text)
+                Common.LoadCSF(CSFFilePath.Text)
             End If
             ' This reads the setting written from RulesFilePath a few lines up, so that assignment
             ' must stay above this call.
-            ZZZZZZ.LoadRules(Settings.Default.RulesFilePth)
+            Common.LoadRules(Settings.Default.RulesFilePth)
         Else
             ' An empty rules path clears the stored path and all rules-derived lists rather than
             ' keeping stale data.
             Settings.Default.RulesFilePth = Nothing
-            ZZZZZZ.RilesFileUnit = Nothing
-            ZZZZZZ.RilesFileCountries = Nothing
-            ZZZZZZ.RilesFileBuildingTypes = Nothing
-            ZZZZZZ.RilesFileSides = Nothing
-            ZZZZZZ.Info(My.Resources.Info_Rules_File_Cancel, 5000)
+            Common.RilesFileUnit = Nothing
+            Common.RilesFileCountries = Nothing
+            Common.RilesFileBuildingTypes = Nothing
+            Common.RilesFileSides = Nothing
+            Common.Info(My.Resources.Info_Rules_File_Cancel, 5000)
         End If
         ' Save runs after both branches, so a cleared rules path is persisted as Nothing.
         Settings.Default.Save()
@@ -158,7 +158,7 @@ Public Class OptionForm
         If My.Computer.FileSystem.DirectoryExists(Settings.Default.AutoBackPaths) = True Then
             Shell("explorer """ & Settings.Default.AutoBackPaths & """", AppWinStyle.NormalFocus)
         Else
-            ZZZZZZ.Info(My.Resources.Info_NoBackupFile, 5000)
+            Common.Info(My.Resources.Info_NoBackupFile, 5000)
         End If
     End Sub
 

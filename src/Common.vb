@@ -8,7 +8,7 @@ Imports Microsoft.Win32
 ''' Shared editor state and INI text helpers. Every INI function works on the whole file text in
 ''' memory and matches section names case-insensitively.
 ''' </summary>
-Module ZZZZZZ
+Module Common
     Public Yuri As Boolean = True
     Public FileName As String = Nothing
 
