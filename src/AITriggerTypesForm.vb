@@ -61,17 +61,17 @@ Public Class AITriggerTypesForm
                 TeamTypess2.Items.Add(TempArray(LoopCount) & " " & GetIni(TeamTypes, TempArray(LoopCount), "Name"))
             End If
         Next
-        If RilesFileCountries Is Nothing Then
+        If RulesFileCountries Is Nothing Then
             Info(My.Resources.Info_Rules_File_Not_Exist, 5000)
         Else
-            Country.Items.AddRange(RilesFileCountries)
+            Country.Items.AddRange(RulesFileCountries)
         End If
-        If RilesFileSides Is Nothing Then
+        If RulesFileSides Is Nothing Then
             ' Without sides from the rules file, the info file's Sides section is used, with its
             ' header line removed by the regex.
             Side.Items.AddRange(Split(System.Text.RegularExpressions.Regex.Replace(GetIniAllValue(InfoFile, "Sides"), "\[Sides\].*\r\n", ""), vbCrLf))
         Else
-            Side.Items.AddRange(RilesFileSides)
+            Side.Items.AddRange(RulesFileSides)
         End If
         Type.Items.AddRange(Split(System.Text.RegularExpressions.Regex.Replace(GetIniAllValue(InfoFile, "AITriggerTypes1"), "\[AITriggerTypes1\].*\r\n", ""), vbCrLf))
     End Sub

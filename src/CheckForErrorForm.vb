@@ -46,7 +46,7 @@ Public Class CheckForErrorForm
         Dim i As Long
         ' .Add is this form's Add, which puts the line into ErrorList on the form's thread.
         With Me
-            If Common.RilesFileUnit Is Nothing Then
+            If Common.RulesFileUnit Is Nothing Then
                 .Add(My.Resources.CheckForError_Info_No_Rules)
             End If
 
@@ -76,8 +76,8 @@ Public Class CheckForErrorForm
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_AITriggerType_TeamTypes2_Not_Exist, "%1", AITriggerTypename), "%2", AITriggerType(14)))
                         End If
                         'Country
-                        If Common.RilesFileUnit IsNot Nothing Then
-                            If Array.IndexOf(Common.RilesFileCountries, AITriggerType(2).Trim) = -1 Then
+                        If Common.RulesFileUnit IsNot Nothing Then
+                            If Array.IndexOf(Common.RulesFileCountries, AITriggerType(2).Trim) = -1 Then
                                 .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_AITriggerType_Country_Not_Exist, "%1", AITriggerTypename), "%2", AITriggerType(2)))
                             End If
                         End If
@@ -168,7 +168,7 @@ Public Class CheckForErrorForm
             Dim TaskForce As String
             num = UBound(TaskForces)
             ' Joined once so each unit lookup is one string search.
-            Dim RilesFileString As String = Join(Common.RilesFileUnit, vbCrLf)
+            Dim RulesFileString As String = Join(Common.RulesFileUnit, vbCrLf)
             Dim Index As Short = 0
             For i = 1 To num
                 FormThread.Send(Sub() Label1.Text = Replace(Replace(Replace(My.Resources.CheckForError_Check_TaskForce, "%1", i.ToString), "%2", TaskForces(i)), "%3", num.ToString), Nothing)
@@ -181,7 +181,7 @@ Public Class CheckForErrorForm
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TaskForce_Group, "%1", TaskForces(i)), "%2", AITriggerTypeText))
                         End If
 
-                        If Common.RilesFileUnit IsNot Nothing Then
+                        If Common.RulesFileUnit IsNot Nothing Then
                             Index = 0
                             ' Slots "0" to "20" are all read, 21 in total; empty slots are skipped
                             ' without stopping the loop.
@@ -195,7 +195,7 @@ Public Class CheckForErrorForm
                                     AITriggerTypeText = Split(AITriggerTypeText, ",")(1)
                                     ' Substring test on the joined rules text, so a unit name
                                     ' found anywhere in it counts as present.
-                                    If RilesFileString.IndexOf(AITriggerTypeText) = -1 Then
+                                    If RulesFileString.IndexOf(AITriggerTypeText) = -1 Then
                                         .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_TaskForce_Unit, "%1", TaskForce), "%2", AITriggerTypeText))
                                     End If
                                 End If

@@ -12,10 +12,10 @@ Module Common
     Public Yuri As Boolean = True
     Public FileName As String = Nothing
 
-    Public RilesFileUnit As String() = Nothing
-    Public RilesFileCountries As String() = Nothing
-    Public RilesFileBuildingTypes As String() = Nothing
-    Public RilesFileSides As String() = Nothing
+    Public RulesFileUnit As String() = Nothing
+    Public RulesFileCountries As String() = Nothing
+    Public RulesFileBuildingTypes As String() = Nothing
+    Public RulesFileSides As String() = Nothing
 
     ''' <summary>
     ''' Each *List string holds a section header on its first line and one name on each following
@@ -462,7 +462,7 @@ NULLOUT:
                 sFile = sFile & Lists(i) + vbCrLf
             End If
         Next
-        RilesFileUnit = Split(sFile, vbCrLf)
+        RulesFileUnit = Split(sFile, vbCrLf)
         sFile = Nothing : sId = Nothing : IDStr = Nothing
         sName = Nothing : sDescription = Nothing : sReturn = Nothing
         sFile = "<all>" & vbCrLf
@@ -473,7 +473,7 @@ NULLOUT:
             If Lists(i) = "" Then Continue For
             sFile = sFile & Lists(i) + vbCrLf
         Next
-        RilesFileCountries = Split(sFile, vbCrLf)
+        RulesFileCountries = Split(sFile, vbCrLf)
 
         Lists = Nothing
 
@@ -503,16 +503,16 @@ NULLOUT:
             End If
             i2 += 1
         Next
-        RilesFileBuildingTypes = Split(sFile, vbCrLf)
+        RulesFileBuildingTypes = Split(sFile, vbCrLf)
         sFile = Nothing : sId = Nothing : IDStr = Nothing
         sName = Nothing : sDescription = Nothing : sReturn = Nothing
         Lists = Nothing
 
         ' Element 0 is the [Sides] header, overwritten with InfoFile's entry 0.
-        RilesFileSides = Split(GetIniAllValue(iRules, "Sides").Trim, vbCrLf)
-        RilesFileSides(0) = GetIni(InfoFile, "Sides", "0")
-        For i = 1 To UBound(RilesFileSides)
-            RilesFileSides(i) = i.ToString & " " & RilesFileSides(i)
+        RulesFileSides = Split(GetIniAllValue(iRules, "Sides").Trim, vbCrLf)
+        RulesFileSides(0) = GetIni(InfoFile, "Sides", "0")
+        For i = 1 To UBound(RulesFileSides)
+            RulesFileSides(i) = i.ToString & " " & RulesFileSides(i)
         Next
         iRules = Nothing
         Dim TempPath As String = My.Computer.Registry.GetValue(My.Resources.Reg_Environment, My.Resources.Reg_Path_Temp, Nothing)

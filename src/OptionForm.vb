@@ -95,10 +95,10 @@ Public Class OptionForm
             ' An empty rules path clears the stored path and all rules-derived lists rather than
             ' keeping stale data.
             Settings.Default.RulesFilePth = Nothing
-            Common.RilesFileUnit = Nothing
-            Common.RilesFileCountries = Nothing
-            Common.RilesFileBuildingTypes = Nothing
-            Common.RilesFileSides = Nothing
+            Common.RulesFileUnit = Nothing
+            Common.RulesFileCountries = Nothing
+            Common.RulesFileBuildingTypes = Nothing
+            Common.RulesFileSides = Nothing
             Common.Info(My.Resources.Info_Rules_File_Cancel, 5000)
         End If
         ' Save runs after both branches, so a cleared rules path is persisted as Nothing.

@@ -313,22 +313,22 @@ Public Class RaAiEditMidForm
     Private Sub 单位列表ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 单位列表ToolStripMenuItem.Click
         My.Forms.Debug.Show()
         ' The list is joined one entry per line.
-        My.Forms.Debug.DebugText.Text = Join(RilesFileUnit, vbCrLf)
+        My.Forms.Debug.DebugText.Text = Join(RulesFileUnit, vbCrLf)
     End Sub
 
     Private Sub 国家列表ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 国家列表ToolStripMenuItem.Click
         My.Forms.Debug.Show()
-        My.Forms.Debug.DebugText.Text = Join(RilesFileCountries, vbCrLf)
+        My.Forms.Debug.DebugText.Text = Join(RulesFileCountries, vbCrLf)
     End Sub
 
     Private Sub 建筑列表ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 建筑列表ToolStripMenuItem.Click
         My.Forms.Debug.Show()
-        My.Forms.Debug.DebugText.Text = Join(RilesFileBuildingTypes, vbCrLf)
+        My.Forms.Debug.DebugText.Text = Join(RulesFileBuildingTypes, vbCrLf)
     End Sub
 
     Private Sub 阵营列表ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 阵营列表ToolStripMenuItem.Click
         My.Forms.Debug.Show()
-        My.Forms.Debug.DebugText.Text = Join(RilesFileSides, vbCrLf)
+        My.Forms.Debug.DebugText.Text = Join(RulesFileSides, vbCrLf)
     End Sub
 
     Private Sub CSFToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CSFToolStripMenuItem1.Click

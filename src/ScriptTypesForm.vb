@@ -246,7 +246,7 @@ Public Class ScriptTypesForm
 
             Case "特定1"
 
-                CommandB.Items.AddRange(RilesFileBuildingTypes)
+                CommandB.Items.AddRange(RulesFileBuildingTypes)
                 CommandB.Text = Split(Me.ScriptBox.Text, ",")(1)
 
                 Dim i As Short

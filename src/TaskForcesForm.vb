@@ -1,10 +1,10 @@
 Public Class TaskForcesForm
     ''' <summary>
-    ''' Each "ID name" line of RilesFileUnit becomes "ID=name" under a [Unit] header, only its
+    ''' Each "ID name" line of RulesFileUnit becomes "ID=name" under a [Unit] header, only its
     ''' first space turning into "=", so GetIni(Unit_, "Unit", ID) can look up a unit's display
     ''' name. This runs when the form is constructed, before Load.
     ''' </summary>
-    Dim Unit_ As String = System.Text.RegularExpressions.Regex.Replace("[Unit]" & vbCrLf & Join(RilesFileUnit, vbCrLf), "(?m)^([^ \r\n]*) ", "$1=")
+    Dim Unit_ As String = System.Text.RegularExpressions.Regex.Replace("[Unit]" & vbCrLf & Join(RulesFileUnit, vbCrLf), "(?m)^([^ \r\n]*) ", "$1=")
     Private Sub TaskForcesForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         ' Saving on close keeps the edits to the table still on screen.
         Call Save_Click(sender, e)
@@ -44,12 +44,12 @@ Public Class TaskForcesForm
             Typec.Items.Add(Split(Type_, vbCrLf)(i))
         Next i
 
-        If RilesFileUnit Is Nothing Then
+        If RulesFileUnit Is Nothing Then
             Info(My.Resources.Info_Rules_File_Not_Exist, 5000)
             Type_ = Replace(GetIniAllValue(InfoFile, "Unit"), "[Unit]" & vbCrLf, "")
             UnitName.Items.AddRange(Split(Type_, vbCrLf))
         Else
-            UnitName.Items.AddRange(RilesFileUnit)
+            UnitName.Items.AddRange(RulesFileUnit)
         End If
 
     End Sub

@@ -28,15 +28,15 @@ Public Class FileTests
         Ui.Run(Sub() Assert.NotNull(InfoFile))
         Ui.LoadRulesFile()
         ' Without a string table the names come from the information file.
-        Assert.Equal({"E1 美国大兵", "E2 动员兵", "MTNK 灰熊坦克", "ORCA 入侵者战机", ""}, RilesFileUnit)
-        Assert.Equal({"131072 盟军发电厂", "131073 盟军兵营", ""}, RilesFileBuildingTypes)
-        Assert.Equal({"<all>", "Americans", "Russians", ""}, RilesFileCountries)
-        Assert.Equal({"0 所有阵营", "1 GDI", "2 Nod"}, RilesFileSides)
+        Assert.Equal({"E1 美国大兵", "E2 动员兵", "MTNK 灰熊坦克", "ORCA 入侵者战机", ""}, RulesFileUnit)
+        Assert.Equal({"131072 盟军发电厂", "131073 盟军兵营", ""}, RulesFileBuildingTypes)
+        Assert.Equal({"<all>", "Americans", "Russians", ""}, RulesFileCountries)
+        Assert.Equal({"0 所有阵营", "1 GDI", "2 Nod"}, RulesFileSides)
         ' With one, a unit whose UIName is a label takes the label's text.
         CSF = "[CSF]" & vbCrLf & "Name:E1=Rifleman" & vbCrLf
         Ui.LoadRulesFile()
-        Assert.Equal("E1 Rifleman", RilesFileUnit(0))
-        Assert.Equal("E2 动员兵", RilesFileUnit(1))
+        Assert.Equal("E1 Rifleman", RulesFileUnit(0))
+        Assert.Equal("E2 动员兵", RulesFileUnit(1))
         CSF = Nothing
     End Sub
 

@@ -19,13 +19,13 @@ Public Class MainWindowTests
                    FileName = Nothing
                    My.Forms.RaAiEditMidForm.Close()
                    InfoFile = Nothing
-                   RilesFileSides = Nothing
+                   RulesFileSides = Nothing
                    Settings.Default.RulesFilePth = Path.Combine(Ui.Folder, "rules.ini")
                    My.Forms.RaAiEditMidForm.Show()
                    Settings.Default.RulesFilePth = Nothing
                End Sub)
-        Assert.Equal("ORCA 入侵者战机", RilesFileUnit(3))
-        Assert.Equal("0 所有阵营", RilesFileSides(0))
+        Assert.Equal("ORCA 入侵者战机", RulesFileUnit(3))
+        Assert.Equal("0 所有阵营", RulesFileSides(0))
     End Sub
 
     <Fact>
