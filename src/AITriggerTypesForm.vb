@@ -285,18 +285,12 @@ Public Class AITriggerTypesForm
         ListBox.SelectedIndex = 9
     End Sub
 
-    ''' <summary>
-    ''' This handler is attached to MinSpecific, so it selects row 10 despite its name.
-    ''' </summary>
-    Private Sub MaxSpecific_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinSpecific.GotFocus
+    Private Sub MinSpecific_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinSpecific.GotFocus
         On Error Resume Next
         ListBox.SelectedIndex = 10
     End Sub
 
-    ''' <summary>
-    ''' This handler is attached to MaxSpecific, so it selects row 11 despite its name.
-    ''' </summary>
-    Private Sub MinSpecific_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MaxSpecific.GotFocus
+    Private Sub MaxSpecific_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles MaxSpecific.GotFocus
         On Error Resume Next
         ListBox.SelectedIndex = 11
     End Sub

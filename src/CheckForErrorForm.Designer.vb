@@ -20,7 +20,7 @@ Partial Class CheckForErrorForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Label1 = New System.Windows.Forms.Label
-        Me.Brush = New System.Windows.Forms.Button
+        Me.RefreshButton = New System.Windows.Forms.Button
         Me.ErrorText = New System.Windows.Forms.TextBox
         Me.CopyAll = New System.Windows.Forms.Button
         Me.ErrorList = New System.Windows.Forms.ListBox
@@ -34,13 +34,13 @@ Partial Class CheckForErrorForm
         Me.Label1.Size = New System.Drawing.Size(0, 12)
         Me.Label1.TabIndex = 0
         '
-        'Brush
+        'RefreshButton
         '
-        Me.Brush.Location = New System.Drawing.Point(396, 4)
-        Me.Brush.Name = "Brush"
-        Me.Brush.Size = New System.Drawing.Size(67, 23)
-        Me.Brush.TabIndex = 4
-        Me.Brush.UseVisualStyleBackColor = True
+        Me.RefreshButton.Location = New System.Drawing.Point(396, 4)
+        Me.RefreshButton.Name = "RefreshButton"
+        Me.RefreshButton.Size = New System.Drawing.Size(67, 23)
+        Me.RefreshButton.TabIndex = 4
+        Me.RefreshButton.UseVisualStyleBackColor = True
         '
         'ErrorText
         '
@@ -76,7 +76,7 @@ Partial Class CheckForErrorForm
         Me.Controls.Add(Me.ErrorList)
         Me.Controls.Add(Me.CopyAll)
         Me.Controls.Add(Me.ErrorText)
-        Me.Controls.Add(Me.Brush)
+        Me.Controls.Add(Me.RefreshButton)
         Me.Controls.Add(Me.Label1)
         Me.MaximizeBox = False
         Me.Name = "CheckForErrorForm"
@@ -86,7 +86,7 @@ Partial Class CheckForErrorForm
 
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Brush As System.Windows.Forms.Button
+    Friend WithEvents RefreshButton As System.Windows.Forms.Button
     Friend WithEvents ErrorText As System.Windows.Forms.TextBox
     Friend WithEvents CopyAll As System.Windows.Forms.Button
     Friend WithEvents ErrorList As System.Windows.Forms.ListBox

@@ -19,7 +19,7 @@ Public Class CheckForErrorForm
 
         'Language Set
         Label1.Text = My.Resources.Form_CheckForError_ErrorListLabel
-        Brush.Text = My.Resources.Form_CheckForError_RefurbishButton
+        RefreshButton.Text = My.Resources.Form_CheckForError_RefurbishButton
         CopyAll.Text = My.Resources.Form_CheckForError_CopyButton
         Text = My.Resources.Form_CheckForError_Title
 
@@ -34,14 +34,14 @@ Public Class CheckForErrorForm
         ' mid-scan.
         FormThread.Send(Sub()
                             CopyAll.Enabled = False
-                            Brush.Enabled = False
+                            RefreshButton.Enabled = False
                         End Sub, Nothing)
 
         'AITriggerType
         Dim num As Long
         Dim AITriggerTypes() As String = Split(Common.AITriggerTypes, vbCrLf)
         Dim AITriggerType() As String
-        Dim AITriggerTypeText As String
+        Dim Value As String
         Dim AITriggerTypename As String
         Dim i As Long
         ' .Add is this form's Add, which puts the line into ErrorList on the form's thread.
@@ -56,13 +56,13 @@ Public Class CheckForErrorForm
             For i = 1 To num
                 AITriggerTypename = Split(AITriggerTypes(i), "=")(0)
                 FormThread.Send(Sub() Label1.Text = Replace(Replace(Replace(My.Resources.CheckForError_Check_AITriggerType, "%1", i.ToString), "%2", AITriggerTypename), "%3", num.ToString), Nothing)
-                AITriggerTypeText = AITriggerTypes(i).Trim
-                If AITriggerTypeText <> "" Then
+                Value = AITriggerTypes(i).Trim
+                If Value <> "" Then
                     Try
                         ' Fields split on commas, so field 0 still holds "name=". A line with
                         ' fewer than 15 fields throws after earlier checks may already have added
                         ' entries.
-                        AITriggerType = Split(AITriggerTypeText, ",")
+                        AITriggerType = Split(Value, ",")
                         'TeamTypes
                         If Common.TeamTypesList.IndexOf(vbCrLf & AITriggerType(1).Trim & vbCrLf) = -1 Then
                             .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_AITriggerType_TeamTypes_Not_Exist, "%1", AITriggerTypename), "%2", AITriggerType(1)))
@@ -102,54 +102,54 @@ Public Class CheckForErrorForm
                 If TeamType <> "" Then
                     Try
                         'VeteranLevel
-                        AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "VeteranLevel")
+                        Value = Common.GetIni(Common.TeamTypes, TeamTypes(i), "VeteranLevel")
                         ' A non-numeric or empty VeteranLevel cannot be compared with the number 1
                         ' and throws, so the team is reported as unknown and its later checks are
                         ' skipped.
-                        If AITriggerTypeText <> 1 Then
-                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_VeteranLevel, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                        If Value <> 1 Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_VeteranLevel, "%1", TeamTypes(i)), "%2", Value))
                         End If
                         'Script
-                        AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "Script")
-                        If Common.ScriptTypesList.IndexOf(vbCrLf & AITriggerTypeText & vbCrLf) = -1 Then
-                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_TeamType_Script_Not_Exist, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                        Value = Common.GetIni(Common.TeamTypes, TeamTypes(i), "Script")
+                        If Common.ScriptTypesList.IndexOf(vbCrLf & Value & vbCrLf) = -1 Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_TeamType_Script_Not_Exist, "%1", TeamTypes(i)), "%2", Value))
                         End If
                         'TaskForce
-                        AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "TaskForce")
-                        If Common.TaskForcesList.IndexOf(vbCrLf & AITriggerTypeText & vbCrLf) = -1 Then
-                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_TeamType_TaskForce_Not_Exist, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                        Value = Common.GetIni(Common.TeamTypes, TeamTypes(i), "TaskForce")
+                        If Common.TaskForcesList.IndexOf(vbCrLf & Value & vbCrLf) = -1 Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_TeamType_TaskForce_Not_Exist, "%1", TeamTypes(i)), "%2", Value))
                         End If
                         'House
-                        AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "House")
-                        If AITriggerTypeText = "Nod" Or AITriggerTypeText = "GDI" Then
-                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_House_Maybe_TS, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
-                        ElseIf AITriggerTypeText <> "<none>" Then
-                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_House, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                        Value = Common.GetIni(Common.TeamTypes, TeamTypes(i), "House")
+                        If Value = "Nod" Or Value = "GDI" Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_House_Maybe_TS, "%1", TeamTypes(i)), "%2", Value))
+                        ElseIf Value <> "<none>" Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_House, "%1", TeamTypes(i)), "%2", Value))
                         End If
                         'Droppod
-                        AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "Droppod")
+                        Value = Common.GetIni(Common.TeamTypes, TeamTypes(i), "Droppod")
                         ' Any value other than exactly "no" warns, including an empty one.
-                        If AITriggerTypeText <> "no" Then
-                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_Droppod, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                        If Value <> "no" Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_Droppod, "%1", TeamTypes(i)), "%2", Value))
                         End If
                         'OnTransOnly
-                        AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "OnTransOnly")
-                        If AITriggerTypeText <> "no" Then
-                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_OnTransOnly, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                        Value = Common.GetIni(Common.TeamTypes, TeamTypes(i), "OnTransOnly")
+                        If Value <> "no" Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_OnTransOnly, "%1", TeamTypes(i)), "%2", Value))
                         End If
                         'IonImmune
-                        AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "IonImmune")
-                        If AITriggerTypeText <> "no" Then
-                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_IonImmune, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                        Value = Common.GetIni(Common.TeamTypes, TeamTypes(i), "IonImmune")
+                        If Value <> "no" Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_IonImmune, "%1", TeamTypes(i)), "%2", Value))
                         End If
 
                         If Common.Yuri Then
                             'MindControlDecision
-                            AITriggerTypeText = Common.GetIni(Common.TeamTypes, TeamTypes(i), "MindControlDecision")
+                            Value = Common.GetIni(Common.TeamTypes, TeamTypes(i), "MindControlDecision")
                             ' Non-numeric text throws here and is reported as unknown; 0 to 5
                             ' inclusive passes.
-                            If AITriggerTypeText < 0 Or AITriggerTypeText > 5 Then
-                                .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_MindControlDecision, "%1", TeamTypes(i)), "%2", AITriggerTypeText))
+                            If Value < 0 Or Value > 5 Then
+                                .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TeamType_MindControlDecision, "%1", TeamTypes(i)), "%2", Value))
                             End If
                         End If
 
@@ -160,7 +160,7 @@ Public Class CheckForErrorForm
             Next
             AITriggerType = Nothing
             TeamTypes = Nothing
-            AITriggerTypeText = Nothing
+            Value = Nothing
 
             'TaskForce
             Dim TaskForces As String()
@@ -176,9 +176,9 @@ Public Class CheckForErrorForm
                 If TaskForce <> "" Then
                     Try
                         'Group
-                        AITriggerTypeText = Common.GetIni(Common.TaskForces, TaskForce, "Group")
-                        If AITriggerTypeText <> "-1" Then
-                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TaskForce_Group, "%1", TaskForces(i)), "%2", AITriggerTypeText))
+                        Value = Common.GetIni(Common.TaskForces, TaskForce, "Group")
+                        If Value <> "-1" Then
+                            .Add(Replace(Replace(My.Resources.CheckForError_Info_Warning_TaskForce_Group, "%1", TaskForces(i)), "%2", Value))
                         End If
 
                         If Common.RulesFileUnit IsNot Nothing Then
@@ -187,16 +187,16 @@ Public Class CheckForErrorForm
                             ' without stopping the loop.
                             Do
                                 'Unit
-                                AITriggerTypeText = Common.GetIni(Common.TaskForces, TaskForce, Index.ToString)
-                                If AITriggerTypeText <> "" Then
+                                Value = Common.GetIni(Common.TaskForces, TaskForce, Index.ToString)
+                                If Value <> "" Then
                                     ' Each slot holds "count,unit"; "2,E1" gives "E1". A slot
                                     ' without a comma throws and ends this task force's slot
                                     ' checks.
-                                    AITriggerTypeText = Split(AITriggerTypeText, ",")(1)
+                                    Value = Split(Value, ",")(1)
                                     ' Substring test on the joined rules text, so a unit name
                                     ' found anywhere in it counts as present.
-                                    If RulesFileString.IndexOf(AITriggerTypeText) = -1 Then
-                                        .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_TaskForce_Unit, "%1", TaskForce), "%2", AITriggerTypeText))
+                                    If RulesFileString.IndexOf(Value) = -1 Then
+                                        .Add(Replace(Replace(My.Resources.CheckForError_Info_Error_TaskForce_Unit, "%1", TaskForce), "%2", Value))
                                     End If
                                 End If
                                 Index += 1
@@ -214,7 +214,7 @@ Public Class CheckForErrorForm
         FormThread.Send(Sub()
                             Label1.Text = Replace(My.Resources.CheckForError_Check_Finish, "%1", ErrorList.Items.Count.ToString)
                             CopyAll.Enabled = True
-                            Brush.Enabled = True
+                            RefreshButton.Enabled = True
                         End Sub, Nothing)
     End Sub
 
@@ -222,7 +222,7 @@ Public Class CheckForErrorForm
         FormThread.Send(Sub() ErrorList.Items.Add(Text), Nothing)
     End Sub
 
-    Private Sub Brush_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Brush.Click
+    Private Sub RefreshButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshButton.Click
         ' The running scan is stopped before the list is cleared and a new one starts.
         Check.Abort()
 

@@ -251,19 +251,19 @@ NULLOUT:
             ' Entry numbers are line index minus 1, so a blank line leaves a gap without shifting
             ' later numbers.
             Dim ListA() As String = Split(TaskForcesList, vbCrLf)
-            Dim Info As String = ListA(0) & vbCrLf
+            Dim TaskForce As String = ListA(0) & vbCrLf
             Dim i As Long
             For i = 1 To UBound(ListA)
                 If ListA(i) <> "" Then
-                    Info = Info & Val(i - 1) & "=" & ListA(i) & vbCrLf
+                    TaskForce = TaskForce & Val(i - 1) & "=" & ListA(i) & vbCrLf
                 End If
             Next
             ListA = Nothing
             ListA = Split(ScriptTypesList, vbCrLf)
-            Dim Trigger As String = ListA(0) & vbCrLf
+            Dim Script As String = ListA(0) & vbCrLf
             For i = 1 To UBound(ListA)
                 If ListA(i) <> "" Then
-                    Trigger = Trigger & Val(i - 1) & "=" & ListA(i) & vbCrLf
+                    Script = Script & Val(i - 1) & "=" & ListA(i) & vbCrLf
                 End If
             Next
             ListA = Nothing
@@ -277,7 +277,7 @@ NULLOUT:
             ListA = Nothing
             ' Order: task force index and bodies, script index and bodies, team index and bodies,
             ' AI triggers, then the rest.
-            Dim Write As String = Info & vbCrLf & TaskForces & Trigger & vbCrLf & ScriptTypes & Team & vbCrLf & TeamTypes & AITriggerTypes & vbCrLf & Other
+            Dim Write As String = TaskForce & vbCrLf & TaskForces & Script & vbCrLf & ScriptTypes & Team & vbCrLf & TeamTypes & AITriggerTypes & vbCrLf & Other
             For i = 0 To 5
                 Write = Regex.Replace(Write, "(" & vbCrLf & "){2,}", "" & vbCrLf & vbCrLf)
             Next
@@ -294,19 +294,19 @@ NULLOUT:
         End Sub
         Sub SaveFileClose()
             Dim ListA() As String = Split(TaskForcesList, vbCrLf)
-            Dim Info As String = ListA(0) & vbCrLf
+            Dim TaskForce As String = ListA(0) & vbCrLf
             Dim i As Long
             For i = 1 To UBound(ListA)
                 If ListA(i) <> "" Then
-                    Info = Info & Val(i - 1) & "=" & ListA(i) & vbCrLf
+                    TaskForce = TaskForce & Val(i - 1) & "=" & ListA(i) & vbCrLf
                 End If
             Next
             ListA = Nothing
             ListA = Split(ScriptTypesList, vbCrLf)
-            Dim Trigger As String = ListA(0) & vbCrLf
+            Dim Script As String = ListA(0) & vbCrLf
             For i = 1 To UBound(ListA)
                 If ListA(i) <> "" Then
-                    Trigger = Trigger & Val(i - 1) & "=" & ListA(i) & vbCrLf
+                    Script = Script & Val(i - 1) & "=" & ListA(i) & vbCrLf
                 End If
             Next
             ListA = Nothing
@@ -318,7 +318,7 @@ NULLOUT:
                 End If
             Next
             ListA = Nothing
-            Dim Write As String = Info & vbCrLf & TaskForces & Trigger & vbCrLf & ScriptTypes & Team & vbCrLf & TeamTypes & AITriggerTypes & vbCrLf & Other
+            Dim Write As String = TaskForce & vbCrLf & TaskForces & Script & vbCrLf & ScriptTypes & Team & vbCrLf & TeamTypes & AITriggerTypes & vbCrLf & Other
             For i = 0 To 5
                 Write = Regex.Replace(Write, "(" & vbCrLf & "){2,}", "" & vbCrLf & vbCrLf)
             Next

@@ -6,7 +6,7 @@ Public Class OptionForm
     ''' Every caption is taken from resources here, including labels the designer sets to fixed
     ''' text.
     ''' </summary>
-    Private Sub Establishment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub OptionForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         OKButton.Text = My.Resources.Form_Option_OKButton
         CancleButton.Text = My.Resources.Form_Option_CancelButton
         Normal.Text = My.Resources.Form_Option_NormalLabel

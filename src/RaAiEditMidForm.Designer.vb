@@ -40,7 +40,7 @@ Partial Class RaAiEditMidForm
         Me.FindMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolCheckError = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator
-        Me.EstablishmentStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.OptionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.DebugToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FileNameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -181,7 +181,7 @@ Partial Class RaAiEditMidForm
         '
         'ToolMenu
         '
-        Me.ToolMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FindMenuItem, Me.ToolCheckError, Me.ToolStripSeparator5, Me.EstablishmentStripMenuItem, Me.ToolStripSeparator1, Me.DebugToolStripMenuItem})
+        Me.ToolMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FindMenuItem, Me.ToolCheckError, Me.ToolStripSeparator5, Me.OptionToolStripMenuItem, Me.ToolStripSeparator1, Me.DebugToolStripMenuItem})
         Me.ToolMenu.Name = "ToolMenu"
         Me.ToolMenu.Size = New System.Drawing.Size(59, 21)
         Me.ToolMenu.Text = My.Resources.Resources.Form_Mid_Menu_Tool
@@ -203,11 +203,11 @@ Partial Class RaAiEditMidForm
         Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
         Me.ToolStripSeparator5.Size = New System.Drawing.Size(149, 6)
         '
-        'EstablishmentStripMenuItem
+        'OptionToolStripMenuItem
         '
-        Me.EstablishmentStripMenuItem.Name = "EstablishmentStripMenuItem"
-        Me.EstablishmentStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.EstablishmentStripMenuItem.Text = My.Resources.Resources.Form_Mid_Menu_Tool_Option
+        Me.OptionToolStripMenuItem.Name = "OptionToolStripMenuItem"
+        Me.OptionToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.OptionToolStripMenuItem.Text = My.Resources.Resources.Form_Mid_Menu_Tool_Option
         '
         'ToolStripSeparator1
         '
@@ -439,7 +439,7 @@ Partial Class RaAiEditMidForm
     Friend WithEvents EditTeamTypes2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents EditAITriggerTypes2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolMenu As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EstablishmentStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FindMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents NotifyIcon As System.Windows.Forms.NotifyIcon

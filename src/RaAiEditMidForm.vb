@@ -14,8 +14,8 @@ Public Class RaAiEditMidForm
             If result = MsgBoxResult.Yes Then
                 ' Saved on this thread, so the file is written before the next one replaces
                 ' FileName and the sections.
-                Dim InputFileName As New clsMultiThreading
-                InputFileName.SaveFile()
+                Dim Saver As New clsMultiThreading
+                Saver.SaveFile()
             End If
             If result = MsgBoxResult.Cancel Then
                 Exit Sub
@@ -86,7 +86,7 @@ Public Class RaAiEditMidForm
         End If
     End Sub
 
-    Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Application.Exit()
     End Sub
 
@@ -94,8 +94,8 @@ Public Class RaAiEditMidForm
     ''' The write runs on a new thread, so this handler returns before the file is written.
     ''' </summary>
     Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripButton.Click, SaveToolStripMenuItem.Click
-        Dim InputFileName As New clsMultiThreading
-        Dim thread As New System.Threading.Thread(AddressOf InputFileName.SaveFile)
+        Dim Saver As New clsMultiThreading
+        Dim thread As New System.Threading.Thread(AddressOf Saver.SaveFile)
         thread.Start()
     End Sub
 
@@ -120,10 +120,10 @@ Public Class RaAiEditMidForm
         ' This uses the same YesNoCancel set as on open.
         Select Case MsgBox(My.Resources.Prompt_Sure_to_save_Close, MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Question)
             Case MsgBoxResult.Yes
-                Dim InputFileName As New clsMultiThreading
+                Dim Saver As New clsMultiThreading
                 ' Here SaveFile runs on the calling thread, so the write completes before the
                 ' window is allowed to close.
-                InputFileName.SaveFile()
+                Saver.SaveFile()
                 e.Cancel = False
             Case MsgBoxResult.Cancel
                 ' Cancel keeps the window open.
@@ -153,7 +153,7 @@ Public Class RaAiEditMidForm
         ToolMenu.Text = My.Resources.Form_Mid_Menu_Tool
         FindMenuItem.Text = My.Resources.Form_Mid_Menu_Tool_Find
         ToolCheckError.Text = My.Resources.Form_Mid_Menu_Tool_CheckError
-        EstablishmentStripMenuItem.Text = My.Resources.Form_Mid_Menu_Tool_Option
+        OptionToolStripMenuItem.Text = My.Resources.Form_Mid_Menu_Tool_Option
         OpenToolStripButton.Text = My.Resources.Form_Mid_Menu_File_Open
         SaveToolStripButton.Text = My.Resources.Form_Mid_Menu_File_Save
         EditTaskForces2.Text = My.Resources.Form_Mid_Menu_Edit_TaskForces
@@ -229,8 +229,8 @@ Public Class RaAiEditMidForm
         ' leaves everything as it was.
         Select Case MsgBox(My.Resources.Prompt_Sure_to_save, MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Question)
             Case MsgBoxResult.Yes
-                Dim InputFileName As New clsMultiThreading
-                InputFileName.SaveFile()
+                Dim Saver As New clsMultiThreading
+                Saver.SaveFile()
             Case MsgBoxResult.Cancel
                 Exit Sub
         End Select
@@ -254,7 +254,7 @@ Public Class RaAiEditMidForm
         FileName = Nothing
     End Sub
 
-    Private Sub EstablishmentStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EstablishmentStripMenuItem.Click
+    Private Sub OptionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionToolStripMenuItem.Click
         OptionForm.Show()
     End Sub
 

@@ -381,7 +381,7 @@ ON_BAD:
         End If
 
         Dim k1 As Short
-        Dim t1 As String = "", t2 As String = ""
+        Dim Actions As String = "", NewSection As String = ""
         Dim old As String
         ' The section text is trimmed so that an unchanged script compares equal to the rebuilt
         ' text and is not rewritten.
@@ -390,12 +390,12 @@ ON_BAD:
 
         For k1 = 0 To ScriptBox.Items.Count - 1
             ' Items "A,1" and "B,2" give "0=A,1" and "1=B,2", each on its own line.
-            t1 = t1 & k1.ToString & "=" & ScriptBox.Items.Item(k1) & vbNewLine
+            Actions = Actions & k1.ToString & "=" & ScriptBox.Items.Item(k1) & vbNewLine
         Next k1
-        t2 = "[" & TableName.Text & "]" & vbNewLine & "Name=" & Name1.Text & vbNewLine & t1
+        NewSection = "[" & TableName.Text & "]" & vbNewLine & "Name=" & Name1.Text & vbNewLine & Actions
 
-        If old <> t2 Then
-            ScriptTypes = Replace(ScriptTypes, old, t2)
+        If old <> NewSection Then
+            ScriptTypes = Replace(ScriptTypes, old, NewSection)
         End If
 
 BAD_998:

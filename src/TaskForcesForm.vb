@@ -211,23 +211,23 @@ Public Class TaskForcesForm
         On Error GoTo L0
         ' Any error jumps to L0, which leaves TaskForces unchanged.
         If TableName.Text = "" Then Exit Sub
-        Dim k As Short, RiesUnit_Info As String, LastSection As String
+        Dim k As Short, NewSection As String, LastSection As String
         
         ' Trimming lets the rebuilt section, which has no trailing line break, compare equal when
         ' nothing has changed.
         LastSection = GetSection(TaskForces, TableName.Text, True).Trim
 
-        RiesUnit_Info = "[" & TableName.Text & "]" & vbCrLf
-        RiesUnit_Info &= "Name=" & Name1.Text & vbCrLf
+        NewSection = "[" & TableName.Text & "]" & vbCrLf
+        NewSection &= "Name=" & Name1.Text & vbCrLf
 
         For k = 0 To UnitListBox.Items.Count - 1
             ' Cutting at the first space drops the display name, and keys are renumbered from 0 in
             ' list order. For example, item "3,XYZ Heavy Tank" at index 0 is written as "0=3,XYZ".
-            RiesUnit_Info &= k.ToString & "=" & Split(UnitListBox.Items(k), " ")(0) & vbCrLf
+            NewSection &= k.ToString & "=" & Split(UnitListBox.Items(k), " ")(0) & vbCrLf
         Next k
-        RiesUnit_Info &= "Group=" & Group.Text
+        NewSection &= "Group=" & Group.Text
         ' Replace swaps every occurrence of the old section text, not only the first.
-        If LastSection <> RiesUnit_Info Then TaskForces = Replace(TaskForces, LastSection, RiesUnit_Info)
+        If LastSection <> NewSection Then TaskForces = Replace(TaskForces, LastSection, NewSection)
 L0:
     End Sub
 
