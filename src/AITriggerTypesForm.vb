@@ -1,6 +1,4 @@
 Public Class AITriggerTypesForm
-    Private TempList() As String = Split(TeamTypesList, vbCrLf)
-
     ''' <summary>
     ''' Runs the selection handler once more so the current entry is auto-saved before closing.
     ''' Errors are ignored so a bad entry cannot block the close.
@@ -51,7 +49,6 @@ Public Class AITriggerTypesForm
             End If
         Next
         TeamTypess2.Items.Add("<none>")
-        TempArray = Nothing
         TempArray = Split(TeamTypesList, vbCrLf)
         For LoopCount = 1 To UBound(TempArray)
             If TempArray(LoopCount) <> "" Then
@@ -85,7 +82,6 @@ Public Class AITriggerTypesForm
         Label1.ForeColor = Color.Black
         Label2.ForeColor = Color.Black
         Label4.ForeColor = Color.Black
-        Label6.ForeColor = Color.Black
         Label6.ForeColor = Color.Black
         Label7.ForeColor = Color.Black
         Label8.ForeColor = Color.Black
@@ -207,7 +203,6 @@ Public Class AITriggerTypesForm
                 Side.Text = Side.Items.Item(i)
             End If
         Next
-        Dim TempString2 As String = ListBox.Items(14)
         If ListBox.Items.Item(15) = "0" Then
             Defend.CheckState = CheckState.Unchecked
         End If
@@ -369,13 +364,11 @@ Public Class AITriggerTypesForm
     Private Sub TeamTypess_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TeamTypess.LostFocus
         On Error Resume Next
         ListBox.Items.Item(1) = Split(TeamTypess.Text, " ")(0)
-        TeamTypess.Text.Trim()
     End Sub
 
     Private Sub Country_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Country.LostFocus
         On Error Resume Next
         ListBox.Items.Item(2) = Country.Text
-        Country.Text.Trim()
     End Sub
 
     Private Sub TechLevel_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TechLevel.LostFocus
@@ -386,7 +379,6 @@ Public Class AITriggerTypesForm
     Private Sub XValue_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles XValue.LostFocus
         On Error Resume Next
         ListBox.Items.Item(5) = XValue.Text
-        XValue.Text.Trim()
     End Sub
 
     ''' <summary>
@@ -461,7 +453,6 @@ Public Class AITriggerTypesForm
     Private Sub ConnectedTeamTypes_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TeamTypess2.LostFocus
         On Error Resume Next
         ListBox.Items.Item(16) = Split(TeamTypess2.Text, " ")(0)
-        TeamTypess2.Text.Trim()
     End Sub
 
     Private Sub Easy_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Easy.CheckedChanged
@@ -506,10 +497,6 @@ Public Class AITriggerTypesForm
         ' The name must end in "-G". TableName_LostFocus has already upper-cased it, because
         ' clicking the button moves focus.
         If TableName.Text.Length < 2 OrElse TableName.Text.Substring(TableName.Text.Length - 2, 2) <> "-G" Then
-            Infoerr(My.Resources.Info_Add_Table_Error_Format, 5000)
-            Exit Sub
-        End If
-        If Mid(TableName.Text, Len(TableName.Text) - 1, 2) <> "-G" Then
             Infoerr(My.Resources.Info_Add_Table_Error_Format, 5000)
             Exit Sub
         End If
@@ -570,8 +557,8 @@ Public Class AITriggerTypesForm
     End Sub
 
     Private Sub TeamTypess_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TeamTypess.SelectedIndexChanged
-        TeamTypesNote.Text = GetIni(TeamTypes, Split(TeamTypess.Text(), " ")(0), "Name")
-        TaskForcesNote.Text = GetIni(TeamTypes, Split(TeamTypess.Text(), " ")(0), "TaskForce")
+        TeamTypesNote.Text = GetIni(TeamTypes, Split(TeamTypess.Text, " ")(0), "Name")
+        TaskForcesNote.Text = GetIni(TeamTypes, Split(TeamTypess.Text, " ")(0), "TaskForce")
     End Sub
 
     Private Sub ConnectedTeamTypes_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TeamTypess2.SelectedIndexChanged
@@ -580,8 +567,8 @@ Public Class AITriggerTypesForm
             TaskForcesNote2.Text = Nothing
             More2.Enabled = False
         Else
-            TeamTypesNote2.Text = GetIni(TeamTypes, Split(TeamTypess2.Text(), " ")(0), "Name")
-            TaskForcesNote2.Text = GetIni(TeamTypes, Split(TeamTypess2.Text(), " ")(0), "TaskForce")
+            TeamTypesNote2.Text = GetIni(TeamTypes, Split(TeamTypess2.Text, " ")(0), "Name")
+            TaskForcesNote2.Text = GetIni(TeamTypes, Split(TeamTypess2.Text, " ")(0), "TaskForce")
             More2.Enabled = True
         End If
     End Sub
@@ -619,10 +606,6 @@ Public Class AITriggerTypesForm
     ''' </summary>
     Private Sub Copy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Copy.Click
         If TableName.Text.Length < 2 OrElse TableName.Text.Substring(TableName.Text.Length - 2, 2) <> "-G" Then
-            Infoerr(My.Resources.Info_Add_Table_Error_Format, 5000)
-            Exit Sub
-        End If
-        If Mid(TableName.Text, Len(TableName.Text) - 1, 2) <> "-G" Then
             Infoerr(My.Resources.Info_Add_Table_Error_Format, 5000)
             Exit Sub
         End If

@@ -1,9 +1,5 @@
-Imports System.Data.SqlClient
-Imports System.Text
 Imports System.Text.RegularExpressions
-Imports System.Windows
 Imports System.Threading
-Imports Microsoft.Win32
 ''' <summary>
 ''' Shared editor state and INI text helpers. Every INI function works on the whole file text in
 ''' memory and matches section names case-insensitively.
@@ -71,7 +67,6 @@ My.Resources.Reg_Ring_Beep, Nothing, Nothing)
     End Sub
     ' 获取某片段中的所有键
     Public Function GetIniAllKey(ByVal FileReader As String, ByVal Section As String) As String
-        Dim Result As String = Nothing
         ' The section must exist: GetSection returns Nothing for a missing one and Regex.Replace
         ' throws on it. The [Section] header stays as the first line of the result.
         FileReader = GetSection(FileReader, Section)
@@ -83,7 +78,6 @@ My.Resources.Reg_Ring_Beep, Nothing, Nothing)
     End Function
     ' 获取某片段中的所有值
     Public Function GetIniAllValue(ByVal FileReader As String, ByVal Section As String) As String
-        Dim Result As String = Nothing
         FileReader = GetSection(FileReader, Section)
         Dim a As String = Regex.Replace(FileReader, "\s*;.*[^" & vbCrLf & "]", "")
         ' Drops from line start through the last '=' on the line, so a value that contains '='
@@ -255,31 +249,28 @@ NULLOUT:
             Dim i As Long
             For i = 1 To UBound(ListA)
                 If ListA(i) <> "" Then
-                    TaskForce = TaskForce & Val(i - 1) & "=" & ListA(i) & vbCrLf
+                    TaskForce = TaskForce & (i - 1) & "=" & ListA(i) & vbCrLf
                 End If
             Next
-            ListA = Nothing
             ListA = Split(ScriptTypesList, vbCrLf)
             Dim Script As String = ListA(0) & vbCrLf
             For i = 1 To UBound(ListA)
                 If ListA(i) <> "" Then
-                    Script = Script & Val(i - 1) & "=" & ListA(i) & vbCrLf
+                    Script = Script & (i - 1) & "=" & ListA(i) & vbCrLf
                 End If
             Next
-            ListA = Nothing
             ListA = Split(TeamTypesList, vbCrLf)
             Dim Team As String = ListA(0) & vbCrLf
             For i = 1 To UBound(ListA)
                 If ListA(i) <> "" Then
-                    Team = Team & Val(i - 1) & "=" & ListA(i) & vbCrLf
+                    Team = Team & (i - 1) & "=" & ListA(i) & vbCrLf
                 End If
             Next
-            ListA = Nothing
             ' Order: task force index and bodies, script index and bodies, team index and bodies,
             ' AI triggers, then the rest.
             Dim Write As String = TaskForce & vbCrLf & TaskForces & Script & vbCrLf & ScriptTypes & Team & vbCrLf & TeamTypes & AITriggerTypes & vbCrLf & Other
             For i = 0 To 5
-                Write = Regex.Replace(Write, "(" & vbCrLf & "){2,}", "" & vbCrLf & vbCrLf)
+                Write = Regex.Replace(Write, "(" & vbCrLf & "){2,}", vbCrLf & vbCrLf)
             Next
             ' Overwrites the file in Windows-1252; characters outside that code page cannot be
             ' stored.
@@ -298,29 +289,26 @@ NULLOUT:
             Dim i As Long
             For i = 1 To UBound(ListA)
                 If ListA(i) <> "" Then
-                    TaskForce = TaskForce & Val(i - 1) & "=" & ListA(i) & vbCrLf
+                    TaskForce = TaskForce & (i - 1) & "=" & ListA(i) & vbCrLf
                 End If
             Next
-            ListA = Nothing
             ListA = Split(ScriptTypesList, vbCrLf)
             Dim Script As String = ListA(0) & vbCrLf
             For i = 1 To UBound(ListA)
                 If ListA(i) <> "" Then
-                    Script = Script & Val(i - 1) & "=" & ListA(i) & vbCrLf
+                    Script = Script & (i - 1) & "=" & ListA(i) & vbCrLf
                 End If
             Next
-            ListA = Nothing
             ListA = Split(TeamTypesList, vbCrLf)
             Dim Team As String = ListA(0) & vbCrLf
             For i = 1 To UBound(ListA)
                 If ListA(i) <> "" Then
-                    Team = Team & Val(i - 1) & "=" & ListA(i) & vbCrLf
+                    Team = Team & (i - 1) & "=" & ListA(i) & vbCrLf
                 End If
             Next
-            ListA = Nothing
             Dim Write As String = TaskForce & vbCrLf & TaskForces & Script & vbCrLf & ScriptTypes & Team & vbCrLf & TeamTypes & AITriggerTypes & vbCrLf & Other
             For i = 0 To 5
-                Write = Regex.Replace(Write, "(" & vbCrLf & "){2,}", "" & vbCrLf & vbCrLf)
+                Write = Regex.Replace(Write, "(" & vbCrLf & "){2,}", vbCrLf & vbCrLf)
             Next
             My.Computer.FileSystem.WriteAllText(FileName, Write, False, System.Text.Encoding.GetEncoding("Windows-1252"))
             ' After this the next save needs FileName set again.
@@ -426,7 +414,6 @@ NULLOUT:
         Dim i As Integer
         Dim iRules As String = Regex.Replace(My.Computer.FileSystem.ReadAllText(RulesFileName), "\s*;.*[^" & vbCrLf & "]", "")
         Dim i2 As Int16 = 0
-        Dim Writes As String = Nothing
         ' Ini keeps only header lines and UIName lines, so UIName lookups avoid the full rules
         ' text.
         Dim PosList As MatchCollection = Regex.Matches(iRules, "(\[.*\].*" & vbCrLf & "|UIName=.*" & vbCrLf & ")")
@@ -440,8 +427,8 @@ NULLOUT:
         Dim Lists() As String = Split(Regex.Replace(GetIniAllValue(iRules, "InfantryTypes") _
                                                      & vbCrLf & GetIniAllValue(iRules, "VehicleTypes") _
                                                      & vbCrLf & GetIniAllValue(iRules, "AircraftTypes"), "\[.*\].*" & vbCrLf, vbCrLf), vbCrLf)
-        Dim sFile As String = Nothing : Dim sId As String = Nothing : Dim IDStr As String = Nothing
-        Dim sName As String = Nothing : Dim sDescription As String = Nothing : Dim sReturn As String = Nothing
+        Dim sFile As String = Nothing : Dim IDStr As String = Nothing
+        Dim sDescription As String = Nothing
         For i = 0 To UBound(Lists)
             If Lists(i) = "" Then Continue For
             If CSF = Nothing Then
@@ -463,8 +450,8 @@ NULLOUT:
             End If
         Next
         RulesFileUnit = Split(sFile, vbCrLf)
-        sFile = Nothing : sId = Nothing : IDStr = Nothing
-        sName = Nothing : sDescription = Nothing : sReturn = Nothing
+        sFile = Nothing : IDStr = Nothing
+        sDescription = Nothing
         sFile = "<all>" & vbCrLf
         Lists = Split(Regex.Replace(GetIniAllValue(iRules, "Countries"), "\[.*\].*" & vbCrLf, vbCrLf), vbCrLf)
         ' The replaced header leaves Lists(0) empty, hence the start at 1; "<all>" is always
@@ -481,8 +468,8 @@ NULLOUT:
         ' The header is replaced with "" here, so Lists(0) is already a building and the loop
         ' starts at 0.
         Lists = Split(Regex.Replace(GetIniAllValue(iRules, "BuildingTypes"), "\[.*\].*" & vbCrLf, ""), vbCrLf)
-        sId = Nothing : IDStr = Nothing
-        sName = Nothing : sDescription = Nothing : sReturn = Nothing
+        IDStr = Nothing
+        sDescription = Nothing
         For i = 0 To UBound(Lists)
             If Lists(i) = "" Then Continue For
             If CSF = Nothing Then
@@ -504,8 +491,8 @@ NULLOUT:
             i2 += 1
         Next
         RulesFileBuildingTypes = Split(sFile, vbCrLf)
-        sFile = Nothing : sId = Nothing : IDStr = Nothing
-        sName = Nothing : sDescription = Nothing : sReturn = Nothing
+        sFile = Nothing : IDStr = Nothing
+        sDescription = Nothing
         Lists = Nothing
 
         ' Element 0 is the [Sides] header, overwritten with InfoFile's entry 0.

@@ -297,10 +297,6 @@ ON_BAD:
             Infoerr(My.Resources.Resources.Info_Add_Table_Error_Format, 5000)
             Exit Sub
         End If
-        If TableName.Text.Substring(TableName.Text.Length - 2, 2) <> "-G" Then
-            Infoerr(My.Resources.Resources.Info_Add_Table_Error_Format, 5000)
-            Exit Sub
-        End If
         If Repeat(TableName.Text) = True Then
             Infoerr(My.Resources.Resources.Info_Add_Table_Error_Repeat, 5000)
             ' A width of 151 marks that the prompt text is showing. TableName_Click checks that

@@ -77,7 +77,7 @@ Public Class TaskForcesForm
         ' Only unit keys 0 through 20 are read. Each value is "count,unitID", and the unit's name
         ' is appended after a space for display.
         For Index = 0 To 20
-            Value = GetIni(TaskForces, TableName.Text, CStr(CInt(Index)))
+            Value = GetIni(TaskForces, TableName.Text, CStr(Index))
             If Value <> "" Then UnitListBox.Items.Add(Value & " " & GetIni(Unit_, "Unit", Split(Value, ",")(1)))
         Next Index
         Group.Text = GetIni(TaskForces, TableName.Text, "Group")
@@ -86,8 +86,8 @@ Public Class TaskForcesForm
     Private Sub UnitListBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnitListBox.SelectedIndexChanged
         On Error Resume Next
         ' Resume Next lets the button state below still update when the item has no comma.
-        UnitName.Text = Split((UnitListBox.Text), ",")(1)
-        UnitNumber.Text = Split((UnitListBox.Text), ",")(0)
+        UnitName.Text = Split(UnitListBox.Text, ",")(1)
+        UnitNumber.Text = Split(UnitListBox.Text, ",")(0)
 
         If UnitListBox.SelectedIndex >= 0 Then
             ChangeUnit.Enabled = True
@@ -103,11 +103,6 @@ Public Class TaskForcesForm
     End Sub
 
     Private Sub AddTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddTable.Click
-
-        If Strings.Right(TableName.Text, 2) <> "-G" Then
-            Infoerr(My.Resources.Info_Add_Table_Error_Format, 5000)
-            Exit Sub
-        End If
 
         If Strings.Right(TableName.Text, 2) <> "-G" Then
             Infoerr(My.Resources.Info_Add_Table_Error_Format, 5000)

@@ -1,7 +1,4 @@
 Public Class TeamTypesForm
-    Dim TempList() As String = Split(ScriptTypesList, vbCrLf)
-    Dim TempList2() As String = Split(TaskForcesList, vbCrLf)
-
     Private Sub TeamTypesForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Closing goes through the selection handler, so pending edits are auto-saved when
         ' AutoSave is checked.
@@ -78,8 +75,6 @@ Public Class TeamTypesForm
         ' The length check keeps Substring from throwing on names of 0 or 1 characters. A name
         ' such as "ABC-G" passes.
         If TableName.Text.Length < 2 OrElse TableName.Text.Substring(TableName.Text.Length - 2, 2) <> "-G" Then
-            Infoerr(My.Resources.Info_Add_Table_Error_Format, 5000)
-        ElseIf Mid(TableName.Text, Len(TableName.Text) - 1, 2) <> "-G" Then
             Infoerr(My.Resources.Info_Add_Table_Error_Format, 5000)
         ElseIf Repeat(TableName.Text) Then
             Infoerr(My.Resources.Info_Add_Table_Error_Repeat, 5000)
@@ -179,7 +174,6 @@ Public Class TeamTypesForm
         For Num1 = 0 To TeamTypesSet.Items.Count - 1
             SectionParameter = SectionParameter & TeamTypesSet.Items(Num1).Text & "=" & TeamTypesSet.Items(Num1).SubItems(1).Text & vbCrLf
         Next
-        Dim _GetSection As String = GetSection(TeamTypes, TableName.Text, True)
         ' The old section text is replaced in place by the rebuilt section.
         TeamTypes = Replace(TeamTypes, GetSection(TeamTypes, TableName.Text, False).Trim, SectionParameter.Trim & vbCrLf)
 L0:
