@@ -6,11 +6,10 @@ Public Class RaAiEditMidForm
     '初始化函数，完成之后载入规则和*.csf文件（如果无法操作，删除设置）
 
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click, OpenToolStripButton.Click
-        Dim Data As String, result As Short
+        Dim Data As String, result As MsgBoxResult
         If FileName <> "" Then
-            ' AbortRetryIgnore (2) plus OkCancel (1) gives 3, the YesNoCancel button set, so the
-            ' answer is Yes, No or Cancel. No falls through and opens a new file without saving.
-            result = MsgBox(My.Resources.Prompt_Sure_to_save, MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Question)
+            ' No falls through and opens a new file without saving.
+            result = MsgBox(My.Resources.Prompt_Sure_to_save, MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question)
             If result = MsgBoxResult.Yes Then
                 ' Saved on this thread, so the file is written before the next one replaces
                 ' FileName and the sections.
@@ -117,8 +116,7 @@ Public Class RaAiEditMidForm
             Exit Sub
         End If
         CheckForErrorForm.Close()
-        ' This uses the same YesNoCancel set as on open.
-        Select Case MsgBox(My.Resources.Prompt_Sure_to_save_Close, MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Question)
+        Select Case MsgBox(My.Resources.Prompt_Sure_to_save_Close, MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question)
             Case MsgBoxResult.Yes
                 Dim Saver As New clsMultiThreading
                 ' Here SaveFile runs on the calling thread, so the write completes before the
@@ -182,8 +180,7 @@ Public Class RaAiEditMidForm
             Settings.Default.Save()
             LoadedRulesFile = My.Resources.Info_Rules_File_Not_Exist
         End If
-        ' A Boolean compared with 0 is True when the file is missing, since False equals 0.
-        If IO.File.Exists(My.Application.Info.DirectoryPath + "\" + My.Resources.Information_File_Name) = 0 Then
+        If Not IO.File.Exists(My.Application.Info.DirectoryPath + "\" + My.Resources.Information_File_Name) Then
             Info(LoadedRulesFile + vbCrLf + _
              My.Resources.Info_Information_File_Not_Exist + My.Application.Info.DirectoryPath + "\" + My.Resources.Information_File_Name, 5000)
         Else
@@ -227,7 +224,7 @@ Public Class RaAiEditMidForm
     Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         ' Yes saves synchronously before the data is dropped, No drops it unsaved, and Cancel
         ' leaves everything as it was.
-        Select Case MsgBox(My.Resources.Prompt_Sure_to_save, MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Question)
+        Select Case MsgBox(My.Resources.Prompt_Sure_to_save, MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question)
             Case MsgBoxResult.Yes
                 Dim Saver As New clsMultiThreading
                 Saver.SaveFile()
