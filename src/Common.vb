@@ -40,15 +40,15 @@ ByVal dwFlags As Int32 _
 My.Resources.Reg_Ring_Error, Nothing, Nothing)
     Public INRING As String = My.Computer.Registry.GetValue( _
 My.Resources.Reg_Ring_Beep, Nothing, Nothing)
-    Private obj As New clsMultiThreading
-    Public th1 As Thread
+    Private Player As New clsMultiThreading
+    Public RingThread As Thread
     ' 显示提示信息
     Public Sub Info(ByVal Text As String, ByVal Time As Integer)
-        Message(Text, Time, ToolTipIcon.Info, AddressOf obj.Ring)
+        Message(Text, Time, ToolTipIcon.Info, AddressOf Player.Ring)
     End Sub
     ' 显示错误信息
     Public Sub Infoerr(ByVal Text As String, ByVal Time As Integer)
-        Message(Text, Time, ToolTipIcon.Error, AddressOf obj.Ringerr)
+        Message(Text, Time, ToolTipIcon.Error, AddressOf Player.Ringerr)
     End Sub
     ''' <summary>
     ''' Shows the text as a balloon of the main window's tray icon for Time milliseconds, or in a
@@ -56,8 +56,8 @@ My.Resources.Reg_Ring_Beep, Nothing, Nothing)
     ''' </summary>
     Private Sub Message(ByVal Text As String, ByVal Time As Integer, ByVal Icon As ToolTipIcon, ByVal Ring As ThreadStart)
         If Settings.Default.Rings Then
-            th1 = New Thread(Ring)
-            th1.Start()
+            RingThread = New Thread(Ring)
+            RingThread.Start()
         End If
         If Settings.Default.InfoBoxs Then
             MsgBox(Text, If(Icon = ToolTipIcon.Error, MsgBoxStyle.Critical, MsgBoxStyle.Information))
